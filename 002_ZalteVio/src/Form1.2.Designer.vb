@@ -1,0 +1,54 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PlayoutDataSetBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents PlaylistBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents PlaylistTableAdapter As ZalteVio.PlayoutDataSetTableAdapters.PlaylistTableAdapter
+    Friend WithEvents Player1 As AudioPlayer2010.Player2010
+    Friend WithEvents Player2 As AudioPlayer2010.Player2010
+    Friend WithEvents Player3 As AudioPlayer2010.Player2010
+    Friend WithEvents Player4 As AudioPlayer2010.Player2010
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents FileListControl1 As FileListControl
+    Friend WithEvents ReadOnlyPlaylistView As System.Windows.Forms.DataGridView
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents TimeLbl As System.Windows.Forms.Label
+    Friend WithEvents IDDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PlaytimeDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TypeDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents AudioPathDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ArtistDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TitleDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DurationDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents IntroDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents NextMarkerDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PlayStartTimeDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents AudioIDPlaylist As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents UDPPort As Winsock_Orcas.Winsock
+    Friend WithEvents ButtonBox As ZalteVio.ButtonBox
+    Friend WithEvents UDPRX As Winsock_Orcas.Winsock
+    Friend WithEvents PlaylistBindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents TCPClient As Winsock_Orcas.Winsock
+    Friend WithEvents UsersTableAdapter1 As ZalteVio.PlayoutDataSetTableAdapters.UsersTableAdapter
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents DateLbl As System.Windows.Forms.Label
+    Friend WithEvents ButtonBox1 As ZalteVio.ButtonBox
+    Public WithEvents PlayoutDataSetMain As ZalteVio.PlayoutDataSet
+    Friend WithEvents PlaylistControl1 As ZalteVio.PlaylistControl
+    Friend WithEvents CatagoriesTableAdapter1 As ZalteVio.PlayoutDataSetTableAdapters.CatagoriesTableAdapter
+    Friend WithEvents HistoryWindow As ZalteVio.HistoryWindow
+    Friend WithEvents CollectionsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents CollectionsTableAdapter As ZalteVio.PlayoutDataSetTableAdapters.CollectionsTableAdapter
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents Txt_Registeredto As System.Windows.Forms.Label
+    Friend WithEvents Lab_ServerState As System.Windows.Forms.Label
+    Friend WithEvents DirectFilePlayBox1 As ZalteVio.DirectFilePlayBox
+    Friend WithEvents PushButtonControl1 As ZalteVio.PushButtonControl
+    Friend WithEvents AutomationActivePanel As CButtonLib.CButton
+    Friend WithEvents AutomationActiveFlasher As System.Windows.Forms.Timer
+    Friend WithEvents TimerDebounce As System.Windows.Forms.Timer
+    Friend WithEvents QuickRecord1 As ZalteVio.QuickRecord
+    Friend WithEvents TimerExtInput As System.Windows.Forms.Timer
+    Friend WithEvents SerialPortGPIBox As System.IO.Ports.SerialPort
+    Friend WithEvents TrackEndingFlasher As System.Windows.Forms.Timer
+End Class

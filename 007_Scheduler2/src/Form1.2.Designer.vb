@@ -1,0 +1,65 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents Tab_General As System.Windows.Forms.TabPage
+    Friend WithEvents Tab_AudioManager As System.Windows.Forms.TabPage
+    Friend WithEvents Tab_PlaylistEditor As System.Windows.Forms.TabPage
+    Friend WithEvents Tab_ClockEditor As System.Windows.Forms.TabPage
+    Friend WithEvents Tab_ClockAssignment As System.Windows.Forms.TabPage
+    Friend WithEvents PlayoutDataSet As Scheduler_2.playoutDataSet
+    Friend WithEvents SchedulerClockListBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents SchedulerClockListTableAdapter As Scheduler_2.playoutDataSetTableAdapters.SchedulerClockListTableAdapter
+    Friend WithEvents SchedulerClockBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents SchedulerClockTableAdapter As Scheduler_2.playoutDataSetTableAdapters.SchedulerClockTableAdapter
+    Friend WithEvents SchedulerClockAssignmentBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents SchedulerClockAssignmentTableAdapter As Scheduler_2.playoutDataSetTableAdapters.SchedulerClockAssignmentTableAdapter
+    Friend WithEvents ClockAssignments1 As Scheduler_2.ClockAssignments
+    Friend WithEvents ClockEditor1 As Scheduler_2.ClockEditor
+    Friend WithEvents AudioManager1 As Scheduler_2.AudioManager
+    Friend WithEvents PlaylistEditor1 As Scheduler_2.PlaylistEditor
+    Friend WithEvents AudioTableAdapter As Scheduler_2.playoutDataSetTableAdapters.AudioTableAdapter
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Combo_Loginuser As System.Windows.Forms.ComboBox
+    Friend WithEvents TxtPassword As System.Windows.Forms.TextBox
+    Friend WithEvents UsersBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents UsersTableAdapter As Scheduler_2.playoutDataSetTableAdapters.UsersTableAdapter
+    Friend WithEvents But_Login As System.Windows.Forms.Button
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents But_Logout As System.Windows.Forms.Button
+    Friend WithEvents Tab_Collections As System.Windows.Forms.TabPage
+    Friend WithEvents CollectionControl1 As Scheduler_2.CollectionControl
+    Friend WithEvents Tab_AdvertClusters As System.Windows.Forms.TabPage
+    Friend WithEvents But_RemoveTime As System.Windows.Forms.Button
+    Friend WithEvents But_AddTime As System.Windows.Forms.Button
+    Friend WithEvents AddAdTimeTextbox As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents ClusterDetails As gListviewControl.gListView
+    Friend WithEvents FileListControl1 As Scheduler_2.FileListControl
+    Friend WithEvents But_Save As System.Windows.Forms.Button
+    Friend WithEvents But_DeleteSelected As System.Windows.Forms.Button
+    Friend WithEvents AdClusterTimes As gListviewControl.gListView
+    Friend WithEvents CheckBox7 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox6 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox5 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox4 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents TimeLabel As System.Windows.Forms.Label
+    Friend WithEvents groupbox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Tab_AuditLog As System.Windows.Forms.TabPage
+    Friend WithEvents AuditDatePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents AuditGrid As System.Windows.Forms.DataGridView
+    Friend WithEvents PlayoutDataSetBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents AuditTransactionsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents AuditTransactionsTableAdapter As Scheduler_2.playoutDataSetTableAdapters.AuditTransactionsTableAdapter
+    Friend WithEvents Audit_OnAir As System.Windows.Forms.CheckBox
+    Friend WithEvents Audit_FaderOpen As System.Windows.Forms.CheckBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Audit_Refresh As System.Windows.Forms.Button
+
+End Class
