@@ -3,7 +3,7 @@ using System;
 
 namespace System_Helper
 {
-    static class filenamehandling
+    public static class filenamehandling
     {
         public static string GetName(string Full)
         {
