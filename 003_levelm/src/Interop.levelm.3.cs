@@ -89,10 +89,31 @@ namespace levelm {
     /// <summary>
     /// Interface _LevelMeter
     /// </summary>
+    // The coclass interface and the event-source interface (no caller uses its add_/remove_ members).
+    [ComImport(), Guid("8630A9C4-5255-4912-A10B-D4F2DE63A157"), CoClass(typeof(LevelMeterClass))]
+    public interface LevelMeter : _LevelMeter, __LevelMeter_Event { }
+    [ComEventInterface(typeof(__LevelMeter), typeof(__LevelMeter_EventProvider)), ComVisible(false)]
+    public interface __LevelMeter_Event { }
+
     [ComImport()]
     [Guid("8630A9C4-5255-4912-A10B-D4F2DE63A157")]
     [TypeLibType((short)4304)]
     public interface _LevelMeter {
+        [DispId(1745027081)] short Level { get; set; }
+        [DispId(1745027080)] short MidLevel { get; set; }
+        [DispId(1745027079)] short HiLevel { get; set; }
+        [DispId(1745027078)] short MaxLevel { get; set; }
+        [DispId(1745027077)] bool ShowPeak { get; set; }
+        [DispId(1745027076)] uint BackColor { get; set; }
+        [DispId(1745027075)] uint LowColor { get; set; }
+        [DispId(1745027074)] uint MidColor { get; set; }
+        [DispId(1745027073)] uint HiColor { get; set; }
+        [DispId(1745027072)] bool Border { get; set; }
+        [DispId(1745027085)] bool Gradient { get; set; }
+        [DispId(1745027084)] short PeakDelay { get; set; }
+        [DispId(1745027083)] bool Reverse { get; set; }
+        [DispId(1745027082)] bool Horizontal { get; set; }
+        [DispId(1745027086)] bool Solid { get; set; }
         /// <summary>
         /// SetPeak
         /// </summary>

@@ -513,7 +513,6 @@ namespace levelm
         }
         public void Dispose() 
         {   
-            Finalize();
             System.GC.SuppressFinalize(this);
         }
     }

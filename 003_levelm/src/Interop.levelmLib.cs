@@ -359,5 +359,20 @@ namespace levelm
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(0x6003001F)]
         public virtual extern void SetPeak([In] short PeakValue);
+        [DispId(0x68030009)] public virtual extern short Level { get; set; }
+        [DispId(0x68030008)] public virtual extern short MidLevel { get; set; }
+        [DispId(0x68030007)] public virtual extern short HiLevel { get; set; }
+        [DispId(0x68030006)] public virtual extern short MaxLevel { get; set; }
+        [DispId(0x68030005)] public virtual extern bool ShowPeak { get; set; }
+        [DispId(0x68030004)] public virtual extern uint BackColor { get; set; }
+        [DispId(0x68030003)] public virtual extern uint LowColor { get; set; }
+        [DispId(0x68030002)] public virtual extern uint MidColor { get; set; }
+        [DispId(0x68030001)] public virtual extern uint HiColor { get; set; }
+        [DispId(0x68030000)] public virtual extern bool Border { get; set; }
+        [DispId(0x6803000D)] public virtual extern bool Gradient { get; set; }
+        [DispId(0x6803000C)] public virtual extern short PeakDelay { get; set; }
+        [DispId(0x6803000B)] public virtual extern bool Reverse { get; set; }
+        [DispId(0x6803000A)] public virtual extern bool Horizontal { get; set; }
+        [DispId(0x6803000E)] public virtual extern bool Solid { get; set; }
     }
 }
