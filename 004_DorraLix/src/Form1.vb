@@ -59,7 +59,8 @@ Public Class Form1
                     ' LoadItem and Save read and write cells by these positions: 0 full path, 1
                     ' short name, 10 start, 11 end, 12 intro, 13 next, 16 daypart, 17 sex. Cell 11
                     ' is shown but never edited or written back.
-                    AudioGrid.Rows.Add(fname, filenamehandling.GetFullName(fname), x.Artist, x.Title, x.Album, x.Genre1, x.Genre2, x.Genre3, x.StartDate, x.EndDate, x.AudioStart, x.AudioEnd, x.IntroMarker, x.NextMarker, x.Year, x.Notes, x.DaypartInfo, x.Sex)
+                    ' Insert at the end, not Add: Mono's Add fills the cells only after the new row is selected.
+                    AudioGrid.Rows.Insert(AudioGrid.Rows.Count, fname, filenamehandling.GetFullName(fname), x.Artist, x.Title, x.Album, x.Genre1, x.Genre2, x.Genre3, x.StartDate, x.EndDate, x.AudioStart, x.AudioEnd, x.IntroMarker, x.NextMarker, x.Year, x.Notes, x.DaypartInfo, x.Sex)
                     ' Lets the form repaint during long scans. Clicks are also handled before the
                     ' scan finishes.
                     Application.DoEvents()
@@ -188,7 +189,7 @@ Public Class Form1
         Player.playaudio()
     End Sub
 
-    Private Sub MetaData1_ErrorInMetadata(ByVal msg As String)
+    Private Sub MetaData1_ErrorInMetadata(ByVal msg As String) Handles MetaData1.ErrorInMetadata
     End Sub
     Function SecondsToDisplayTime(ByVal seconds As Double)
         ' Seconds become whole milliseconds. Only minutes, seconds and the first two millisecond
@@ -272,10 +273,10 @@ Public Class Form1
     Private Sub But_SaveMove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles But_SaveMove.Click
         Save()
         ' Save runs first because it writes to the path in AudioPathTxt, which no longer exists
-        ' after the move. The name is cut at the last backslash, and that backslash is kept:
+        ' after the move. The name is cut at the last backslash (or slash), and that separator is kept:
         ' "D:\In\a.mp3" moved to "E:\Done" becomes "E:\Done\\a.mp3". File.Move throws if the
         ' target already exists.
-        System.IO.File.Move(AudioPathTxt.Text, TextBox_MovePath.Text & "\" & AudioPathTxt.Text.ToString.Remove(0, AudioPathTxt.Text.ToString.LastIndexOf("\")))
+        System.IO.File.Move(AudioPathTxt.Text, TextBox_MovePath.Text & "\" & AudioPathTxt.Text.ToString.Remove(0, AudioPathTxt.Text.ToString.LastIndexOfAny("\/")))
         ' Removing the selected row changes the selection, so SelectionChanged may load another
         ' row here. Save has already turned the button grey, so no save prompt follows.
         AudioGrid.Rows.Remove(AudioGrid.Rows(selectedrow))
