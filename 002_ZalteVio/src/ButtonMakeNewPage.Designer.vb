@@ -2,6 +2,7 @@ Option Strict On
 Option Explicit On
 
 
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class ButtonMakeNewPage
     Inherits System.Windows.Forms.Form
 

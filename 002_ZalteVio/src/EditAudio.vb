@@ -199,23 +199,10 @@ Public Class EditAudio
         Return FoundLevel
     End Function
 
-    ''' <summary>
-    ''' The milliseconds are padded to three digits and cut to two, so the time is truncated rather
-    ''' than rounded: 83.456 s shows as "01:23.45". Hours are not part of the string.
-    ''' </summary>
-    Function SecondsToDisplayTime(ByVal seconds As Double)
-        Dim ts As New TimeSpan(0, 0, 0, 0, seconds * 1000)
-        Dim ms As Integer = ts.Milliseconds
-        Dim s As Integer = ts.Seconds
-        Dim m As Integer = ts.Minutes
-        Dim timestring As String = m.ToString.PadLeft(2, "0") + ":" + s.ToString.PadLeft(2, "0") + "." + ms.ToString.PadLeft(3, "0").Substring(0, 2)
-        SecondsToDisplayTime = timestring
-    End Function
-
     Private Sub RecalcDisplayTimes()
-        IntroTimeLbl2.Text = SecondsToDisplayTime(AudioIntroTime)
-        NextTimeLbl2.Text = SecondsToDisplayTime(AudioNextMarker)
-        StartTimeLbl2.Text = SecondsToDisplayTime(AudioStartTime)
+        IntroTimeLbl2.Text = PlaylistControl.SecondsToDisplayTime(AudioIntroTime)
+        NextTimeLbl2.Text = PlaylistControl.SecondsToDisplayTime(AudioNextMarker)
+        StartTimeLbl2.Text = PlaylistControl.SecondsToDisplayTime(AudioStartTime)
     End Sub
 
     Private Sub ButPlayEnd_Click(sender As Object, e As EventArgs) Handles ButPlayEnd.Click

@@ -158,18 +158,27 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub UDPClockSendCommands()
-        Do
+    Private Sub UDPClockSendCommands() Handles SendClockUDP.DoWork
+        Do While UDPClockCommandQueue.Count > 0
             WriteLog("Sending Clock Screen update: " & UDPClockCommandQueue.Peek & " to " & UDPClock.RemoteHost)
             UDPClock.Send(UDPClockCommandQueue.Dequeue)
-        Loop Until UDPClockCommandQueue.Count = 0
+        Loop
     End Sub
 
-    Private Sub UDPGPISendCommands()
-        Do
+    Private Sub UDPGPISendCommands() Handles SendGPIUDP.DoWork
+        Do While UDPGPICommandQueue.Count > 0
             If Not UDPGPICommandQueue.Peek.StartsWith("TRACKEND") Then WriteLog("Sending UDP GPI update: " & UDPGPICommandQueue.Peek & " to " & UDPGPITX.RemoteHost)
             UDPGPITX.Send(UDPGPICommandQueue.Dequeue)
-        Loop Until UDPGPICommandQueue.Count = 0
+        Loop
+    End Sub
+
+    ' A command queued while a worker was finishing found it busy: it goes out now.
+    Private Sub SendClockUDP_RunWorkerCompleted() Handles SendClockUDP.RunWorkerCompleted
+        If UDPClockCommandQueue.Count > 0 Then SendClockUDP.RunWorkerAsync()
+    End Sub
+
+    Private Sub SendGPIUDP_RunWorkerCompleted() Handles SendGPIUDP.RunWorkerCompleted
+        If UDPGPICommandQueue.Count > 0 Then SendGPIUDP.RunWorkerAsync()
     End Sub
 
     Private Sub sendstatus_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles sendstatus.DoWork

@@ -39,7 +39,7 @@ Partial Public Class Form1
         SplashScreen.Label_Loading.Text = "System Starting...."
         ' The build date comes from the executable's linker timestamp. It is turned into text and
         ' parsed back under the en-GB culture set above.
-        Dim rms As Date = CDate(SplashScreen.RetrieveLinkerTimestamp(My.Application.Info.DirectoryPath & "\zaltevio.exe").ToString)
+        Dim rms As Date = CDate(SplashScreen.RetrieveLinkerTimestamp(Application.ExecutablePath).ToString)
         DateBuild = rms
         WriteSystemInfoToLog()
 

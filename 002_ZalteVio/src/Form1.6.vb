@@ -166,7 +166,7 @@ Partial Public Class Form1
                     Dim alreadyopen As Boolean = False
                     ' Matching is by process name without extension, so at most one
                     ' StreamingPlayer is started from here.
-                    For Each runningProcess As Process In Process.GetProcesses
+                    For Each runningProcess As Process In Process.GetProcessesByName("StreamingPlayer")
                         If runningProcess.ProcessName = "StreamingPlayer" Then
                             alreadyopen = True
                             Exit For

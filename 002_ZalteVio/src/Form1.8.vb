@@ -257,7 +257,7 @@ FinishTick:
     End Function
     Private Sub CheckAllPlaylistHoursAreLoaded()
         Dim LoadHour As DateTime = Now.AddHours(1)
-        For int = 1 To 4
+        For int As Integer = 1 To 4
             If PlaylistControl1.DoesHourExistInPlaylist(LoadHour.ToString("HH")) = False Then
                 WriteLog("Trying to load hour " & LoadHour.ToString("HH") & " to the playlist")
                 PlaylistControl1.FillPlaylistHour(LoadHour, 0)

@@ -475,7 +475,6 @@ Partial Class PlaylistControl
         '
         Me.EventsUserDefBindingSource.DataMember = "EventsUserDef"
         Me.EventsUserDefBindingSource.DataSource = Me.PlayoutDataSet
-        Me.EventsUserDefBindingSource.Sort = "AltText"
         '
         'PlayoutDataSet
         '
@@ -503,6 +502,7 @@ Partial Class PlaylistControl
         Me.PlaylistWindowMenu1.ResumeLayout(False)
         CType(Me.EventsUserDefBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PlayoutDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.EventsUserDefBindingSource.Sort = "AltText"
         Me.ResumeLayout(False)
 
     End Sub

@@ -3,7 +3,7 @@ Public NotInheritable Class SplashScreen
 
     Private Sub SplashScreen_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'read the linker assembly time, written no matter where it is deployed or on which machine
-        Dim d As Date = CType(RetrieveLinkerTimestamp(My.Application.Info.DirectoryPath & "\" & "zaltevio.exe").ToString, Date)
+        Dim d As Date = CType(RetrieveLinkerTimestamp(Application.ExecutablePath).ToString, Date)
         Label2.Text = "File Build Date : " & d.ToString
         'now, your label has the embedded built time
 

@@ -29,7 +29,7 @@ Namespace My
             ElseIf AssemblyName.Name = "GridButtons" Then
                 Return System.Reflection.Assembly.Load(My.Resources.GridButtons)
             ElseIf AssemblyName.Name = "Ludiosoft.ConfigurationFile" Then
-                Return System.Reflection.Assembly.Load(My.Resources.Ludiosoft_ConfigurationFile)
+                Return System.Reflection.Assembly.Load(My.Resources.Veltalio_ConfigurationFile)
             ElseIf AssemblyName.Name = "Record Control 2010" Then
                 Return System.Reflection.Assembly.Load(My.Resources.Record_Control_2010)
             ElseIf AssemblyName.Name = "WaveGraph" Then

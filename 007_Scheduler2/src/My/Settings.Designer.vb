@@ -39,6 +39,16 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString), _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1;Initial Catalog=playout;User ID=sa;Password=playout")> _
+        Public ReadOnly Property playoutConnectionString() As String
+            Get
+                Return CType(Me("playoutConnectionString"), String)
+            End Get
+        End Property
     End Class
 End Namespace
 
