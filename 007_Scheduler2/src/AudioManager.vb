@@ -554,6 +554,44 @@ Partial Public Class AudioManager
         somethingchanged()
     End Sub
 
+    Private Sub But_DetectCrossfade_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles But_DetectCrossfade.Click
+        If CurrentEditingID = 0 Then Exit Sub
+        Dim path As String = AudioPathTxt.Text
+        If filesearch <> "" Then path = path.Replace(filesearch, filereplace)
+        ' The RMS level in dBFS of each 50 ms window, all channels together.
+        Dim levels As New List(Of Double)
+        Try
+            Using reader As New NAudio.Wave.WaveFileReader(path)
+                Dim window As Integer = reader.WaveFormat.SampleRate \ 20
+                Dim sum As Double = 0, frames As Integer = 0
+                Dim frame As Single() = reader.ReadNextSampleFrame()
+                While frame IsNot Nothing
+                    For Each s As Single In frame
+                        sum += s * s
+                    Next
+                    frames += 1
+                    If frames = window Then
+                        levels.Add(10 * Math.Log10(sum / (frames * frame.Length) + 1.0E-20))
+                        sum = 0 : frames = 0
+                    End If
+                    frame = reader.ReadNextSampleFrame()
+                End While
+            End Using
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
+        End Try
+        ' Next goes at the end of the last window above -30 dBFS; the track fades when more than 2 s pass
+        ' between the last window within 10 dB of its loudest one and that point, else it ends.
+        Dim lastSound As Integer = levels.FindLastIndex(Function(l) l > -30)
+        If lastSound < 0 Then Exit Sub
+        Dim loud As Double = levels.Max() - 10
+        Dim lastLoud As Integer = levels.FindLastIndex(Function(l) l > loud)
+        NextMarkLbl.Text = (lastSound + 1) / 20
+        EndTypeCombo.SelectedIndex = EndTypeCombo.FindStringExact(If((lastSound - lastLoud) / 20 > 2, "Fade", "End"))
+        somethingchanged()
+    End Sub
+
     Private Sub ButPlayEnd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButPlayEnd.Click
         Player.ejectaudio()
         If Player.CheckFileExists(AudioPathTxt.Text) Then

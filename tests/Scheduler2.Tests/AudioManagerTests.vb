@@ -246,4 +246,33 @@ Public Class AudioManagerTests
             File.Delete(wav)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub DetectCrossfadeSetsNextWhereTheSoundEndsAndSavesIt()
+        ' A full-level 440 Hz tone for 10 s, then 3 s of silence, 8 kHz mono 16-bit.
+        Dim wav = CStr(Stored(ids(2), "AudioPath"))
+        Using w As New BinaryWriter(File.Create(wav))
+            Dim data As Integer = 8000 * 2 * 13
+            w.Write("RIFF".ToCharArray()) : w.Write(36 + data) : w.Write("WAVEfmt ".ToCharArray())
+            w.Write(16) : w.Write(CShort(1)) : w.Write(CShort(1)) : w.Write(8000) : w.Write(16000) : w.Write(CShort(2)) : w.Write(CShort(16))
+            w.Write("data".ToCharArray()) : w.Write(data)
+            For i As Integer = 0 To 8000 * 13 - 1
+                w.Write(If(i < 80000, CShort(32767 * Math.Sin(2 * Math.PI * 440 * i / 8000)), 0S))
+            Next
+        End Using
+        Try
+            SelectRows(ids(2))
+            Control(Of Button)("But_DetectCrossfade").PerformClick()
+            Assert.Equal(10.0, CDbl(Control(Of Label)("NextMarkLbl").Text))
+            Assert.Equal("End", Control(Of ComboBox)("EndTypeCombo").Text)
+            Assert.Equal(Color.Red, Control(Of Button)("But_Save").BackColor)
+
+            Control(Of Button)("But_Save").PerformClick()
+            Assert.Equal(10D, CDec(Stored(ids(2), "Next")))
+            Assert.Equal("End", Stored(ids(2), "EndType"))
+        Finally
+            Find(Of AudioPlayer2010.Player2010)(manager, "Player").ejectaudio()
+            File.Delete(wav)
+        End Try
+    End Sub
 End Class
