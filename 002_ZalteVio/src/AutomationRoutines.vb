@@ -396,6 +396,9 @@ Partial Public Class Form1
 
     Private Sub Timer_SerialSend_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer_SerialSend.Tick
 
+        ' Mono's SerialPort raises no DataReceived: under Mono, input that has arrived is read here, on the UI thread.
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso SerialPortGPIBox.IsOpen AndAlso SerialPortGPIBox.BytesToRead > 0 Then Processserial(SerialPortGPIBox, EventArgs.Empty)
+
         ' The whole queue is drained on each tick. A write that fails is logged, and that item is
         ' lost because it has already been dequeued.
         If SerialOutQueue.Count > 0 Then
