@@ -10,6 +10,7 @@ Imports Xunit
 ' ZalteVio's playlist and automation jobs on the started main form (Form1, the default instance the
 ' program runs), with the stand-in decks and the SQL Server stand-in at the settings' address. Each
 ' test adds its own rows and removes them.
+<Collection("ZalteVio program")>
 Public Class AutomationTests
 
     Private Shared ReadOnly Asm As Assembly = GetType(Form1).Assembly
@@ -122,7 +123,8 @@ Public Class AutomationTests
                                            Finally
                                                WindowsFormsSynchronizationContext.AutoInstall = True
                                                ' The program's sockets end with its process; here they are closed for the tests after.
-                                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                               ' Only this thread's forms: the running program of the collection stays.
+                                               For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(o) Not o.InvokeRequired).ToList()
                                                    If TypeOf f Is Form1 Then
                                                        For n As Integer = 1 To 4
                                                            Part(f, "Player" & n).stopall()

@@ -7,6 +7,7 @@ Imports Xunit
 ' The button box, file list, button set-up and free-licence dialog of ZalteVio, joined as Form1 joins
 ' them (default form instances, Form1's handlers), against the SQL Server stand-in at the settings'
 ' address. Controls are pressed the way Windows Forms delivers the mouse to them.
+<Collection("ZalteVio program")>
 Public Class ButtonAndFileListTests
 
     Private Shared ReadOnly Asm As Assembly = GetType(ButtonBox).Assembly

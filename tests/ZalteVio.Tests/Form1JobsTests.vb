@@ -62,7 +62,11 @@ Public Class RunningZalteVio
                                                                     End Sub
                                   Main = DefaultForm("Form1")
                                   AddHandler Main.Shown, Sub(s, e) ready.Set()
-                                  Application.Run(Main)
+                                  ' Under Mono, Application.ExitThread on a thread with no loop of its own (a licence
+                                  ' cancel in another test) ends this first UI thread's loop: the program runs on.
+                                  Do
+                                      Application.Run(Main)
+                                  Loop Until Main.IsDisposed
                               End Sub)
         uiThread.SetApartmentState(ApartmentState.STA)
         uiThread.IsBackground = True
@@ -195,13 +199,21 @@ Public Class RunningZalteVio
     End Sub
 End Class
 
+' The program is single-instance: one start (with the serial GPI box on its COM port) serves every class
+' of this collection, and its UI thread, which makes the process's first control, runs until they end
+' (Mono's Windows Forms posts every thread's callbacks to that thread).
+<CollectionDefinition("ZalteVio program")>
+Public Class ZalteVioProgram
+    Implements ICollectionFixture(Of SerialGpiBox)
+End Class
+
+<Collection("ZalteVio program")>
 Public Class Form1JobsTests
-    Implements IClassFixture(Of RunningZalteVio)
 
     Private ReadOnly zv As RunningZalteVio
 
-    Public Sub New(ByVal program As RunningZalteVio)
-        zv = program
+    Public Sub New(ByVal box As SerialGpiBox)
+        zv = box.Zv
         zv.Run(Sub() zv.Main.Activate())
     End Sub
 
@@ -230,6 +242,8 @@ Public Class Form1JobsTests
 
     <Fact>
     Public Sub AUdpStartStartsDeck1AndItsStateGoesOutAsGpi()
+        ' A start within the deck's debounce time of the last one (the serial box's test) is ignored.
+        zv.Wait(Function() Not zv.Deck(1).Timer_Debounce.Enabled, "deck 1 debounced")
         zv.QueueItem()
         RunningZalteVio.SendUdp("START1")
         zv.Wait(Function() zv.Deck(1).playingstate = "Playing", "deck 1 playing")

@@ -5,6 +5,7 @@ Imports Xunit
 
 ' ZalteVio's on-air playlist (PlaylistControl) as Form1 joins it, filled from the Playlist table of
 ' the SQL Server stand-in at the settings' address.
+<Collection("ZalteVio program")>
 Public Class PlaylistControlTests
 
     Private Shared ReadOnly Asm As Assembly = GetType(PlaylistControl).Assembly

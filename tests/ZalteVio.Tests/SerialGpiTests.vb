@@ -50,8 +50,8 @@ Public Class SerialGpiBox
     End Sub
 End Class
 
+<Collection("ZalteVio program")>
 Public Class SerialGpiTests
-    Implements IClassFixture(Of SerialGpiBox)
 
     Private ReadOnly gpi As SerialGpiBox
     Private ReadOnly zv As RunningZalteVio
