@@ -293,6 +293,22 @@ Public Class Form1JobsTests
     End Sub
 
     <Fact>
+    Public Sub AFileDroppedBelowThePlaylistIsAddedAtItsEnd()
+        Dim grid As DataGridView = zv.Ui(Function() CType(RunningZalteVio.Part(zv.F("PlaylistControl1"), "PlaylistWindow"), DataGridView))
+        Dim rows As Integer = zv.Ui(Function() grid.Rows.Count)
+        zv.Ui(Function()
+                  zv.Main.GetType().GetField("dragdropsource", RunningZalteVio.Flags).SetValue(zv.Main, "FileList")
+                  Dim below As Point = grid.PointToScreen(New Point(5, grid.Height - 2))
+                  Dim data As New DataObject(zv.AudioID.ToString)
+                  GetType(Control).GetMethod("OnDragDrop", RunningZalteVio.Flags).Invoke(grid, {New DragEventArgs(data, 0, below.X, below.Y, DragDropEffects.Copy, DragDropEffects.Copy)})
+                  Return True
+              End Function)
+        Assert.Equal(rows + 1, zv.Ui(Function() grid.Rows.Count))
+        Assert.Equal(zv.AudioID, zv.Ui(Function() CInt(grid.Rows(grid.Rows.Count - 1).Cells("AudioID").Value)))
+        zv.Run(Sub() grid.Rows.RemoveAt(grid.Rows.Count - 1))
+    End Sub
+
+    <Fact>
     Public Sub AnInstantFileOverUdpPlaysOnDeck4AndItsDumpGoesToTheHistory()
         RunningZalteVio.SendUdp("INSTANTFILE {" & Path.GetFileNameWithoutExtension(zv.Wave) & "}")
         zv.Wait(Function() zv.Deck(4).playingstate = "Playing", "deck 4 playing")
