@@ -138,8 +138,10 @@ Public Class AutomationTests
                                            End Try
                                        End Sub)
         ui.SetApartmentState(Threading.ApartmentState.STA)
-        ui.Start()
-        ui.Join()
+        RunningZalteVio.Paused(Sub()
+                                   ui.Start()
+                                   ui.Join()
+                               End Sub)
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 

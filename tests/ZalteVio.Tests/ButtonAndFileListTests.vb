@@ -110,8 +110,12 @@ Public Class ButtonAndFileListTests
                                        End Sub)
         ui.SetApartmentState(Threading.ApartmentState.STA)
         ui.IsBackground = True
-        ui.Start()
-        If Not ui.Join(TimeSpan.FromSeconds(60)) Then Throw New TimeoutException("A dialog did not close.")
+        Dim ended As Boolean
+        RunningZalteVio.Paused(Sub()
+                                   ui.Start()
+                                   ended = ui.Join(TimeSpan.FromSeconds(60))
+                               End Sub)
+        If Not ended Then Throw New TimeoutException("A dialog did not close.")
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 

@@ -72,6 +72,27 @@ Public Class RunningZalteVio
         uiThread.IsBackground = True
         uiThread.Start()
         If Not ready.WaitOne(60000) Then Throw New TimeoutException("Form1 did not start")
+        Current = Me
+    End Sub
+
+    ' The started program, for the tests that run a form on a thread of their own.
+    Public Shared Current As RunningZalteVio
+
+    ' Mono's drawing (libgdiplus over pango) is not safe from two threads at once: while such a test
+    ' runs, the program's UI thread waits.
+    Public Shared Sub Paused(ByVal body As Action)
+        If Current Is Nothing Then body() : Return
+        Dim held As New ManualResetEvent(False), done As New ManualResetEvent(False)
+        Current.Main.BeginInvoke(New Action(Sub()
+                                                held.Set()
+                                                done.WaitOne()
+                                            End Sub))
+        held.WaitOne()
+        Try
+            body()
+        Finally
+            done.Set()
+        End Try
     End Sub
 
     ' Today's log as the program writes it: under MONO_IOMAP into the folder the start command makes,
