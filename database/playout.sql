@@ -20,7 +20,7 @@ CREATE TABLE [dbo].[Audio] (
   [Category]            NTEXT          NULL,
   [TriggerEvent]        NTEXT          NULL,
   [EventTime]           DECIMAL(18,2)  NULL,
-  [AutoStop]            INT            NULL,
+  [AutoStop]            INT            NOT NULL DEFAULT 0,
   [XML]                 NVARCHAR(MAX)  NULL,
   [Genre2]              NTEXT          NULL,
   [Genre3]              NTEXT          NULL,

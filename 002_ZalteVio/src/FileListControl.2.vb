@@ -29,11 +29,15 @@ Partial Public Class FileListControl
 
     ''' <summary>
     ''' EditAudio saves to the database itself and refreshes the item in Form1.audiotable; the list
-    ''' is read again after OK.
+    ''' is read again after OK. The dialog's category list and daypart grid are made as it shows, so
+    ''' the item is read in then.
     ''' </summary>
     Private Sub EditAudioMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles EditAudioMenuItem.Click
-        If CurrentAudioID() = 0 Then Exit Sub
-        EditAudio.ReloadData(CurrentAudioID())
+        Dim id As Integer = CurrentAudioID()
+        If id = 0 Then Exit Sub
+        Dim reload As EventHandler = Sub() EditAudio.ReloadData(id)
+        AddHandler EditAudio.Shown, reload
         If EditAudio.ShowDialog() = DialogResult.OK Then fillaudio()
+        RemoveHandler EditAudio.Shown, reload
     End Sub
 End Class

@@ -8,11 +8,12 @@ Partial Public Class Form1
 
 
     Private Sub DeleteOldLogFiles()
-        If Directory.Exists("c:\playout\systemlog") Then
+        ' Forward slashes: Windows takes them, and Mono finds the folder its path mapping writes the logs to.
+        If Directory.Exists("c:/playout/systemlog") Then
 
             Try
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles( _
-        "c:\playout\systemlog", FileIO.SearchOption.SearchTopLevelOnly, "log*.txt")
+        "c:/playout/systemlog", FileIO.SearchOption.SearchTopLevelOnly, "log*.txt")
                     Try
 
 
@@ -37,7 +38,7 @@ Partial Public Class Form1
             'error files
             Try
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles( _
-        "c:\playout\systemlog", FileIO.SearchOption.SearchTopLevelOnly, "error*.txt")
+        "c:/playout/systemlog", FileIO.SearchOption.SearchTopLevelOnly, "error*.txt")
                     Try
 
 

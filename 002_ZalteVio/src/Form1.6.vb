@@ -47,8 +47,8 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Always returns Nothing. Nothing here is caught, so a malformed event text throws back to
-    ''' the caller.
+    ''' Returns True when the playlist load stops here (004 from the playlist in manual mode), else
+    ''' Nothing. Nothing here is caught, so a malformed event text throws back to the caller.
     ''' </summary>
     Public Function ProcessEvents(ByVal EventText As String, ByVal playernumber As Integer, ByVal FromPlaylist As Boolean)
         ' The code is the first three characters, but text shorter than four characters is
@@ -94,18 +94,19 @@ Partial Public Class Form1
 
                 Case "004"
 
-                    ' In auto mode SequenceState stays True, so the player keeps sequencing.
-                    ' Otherwise this event clears it.
+                    ' In auto mode SequenceState stays True, so the player keeps sequencing and
+                    ' the load goes on past this row. Otherwise this event clears it.
                     If players(playernumber).SequenceState = True Then
                         'we are asked to repump or play next and we are a repumping player
                         'remove this row from the playlist
                         If AutoMode = False Then
                             players(playernumber).SequenceState = False
                         End If
-                        If FromPlaylist = True Then
-                            ' Row 0 is the event's own row, dropped once it has been handled.
+                        If FromPlaylist = True And AutoMode = False Then
+                            ' Row 0 is the event's own row, dropped once it has been handled; the
+                            ' load stops here, as after a load that finds 004 next.
                             PlaylistControl1.PlaylistWindow.Rows.RemoveAt(0)
-                            Return Nothing
+                            Return True
                         End If
                     End If
 
@@ -171,6 +172,11 @@ Partial Public Class Form1
                             alreadyopen = True
                             Exit For
                         End If
+                    Next
+                    ' Under Mono the player's process is named after the runtime; its command line names the program.
+                    For Each runningProcess As Process In Process.GetProcesses()
+                        Dim cmdline As String = "/proc/" & runningProcess.Id & "/cmdline"
+                        If System.IO.File.Exists(cmdline) AndAlso System.IO.File.ReadAllText(cmdline).Split(ChrW(0)).Any(Function(arg) arg.EndsWith("StreamingPlayer.exe")) Then alreadyopen = True
                     Next
 
                     ' Both conditions are evaluated, and a missing executable skips the start

@@ -190,9 +190,9 @@ Partial Public Class Form1
         If PlaylistControl1.PlaylistWindow.SelectedRows(0).Cells("AudioID").Value = EditWindow.FirstID Then 'rudimetary check to see if its still in the same place
             Dim startrow As Integer = PlaylistControl1.PlaylistWindow.SelectedRows(0).Index
             Dim mbi As Integer = 1 'Counter for marker times.
-            ' Covers numberofblocks + 1 grid rows from the selection; mbi advances only on rows
+            ' Covers the numberofblocks grid rows the editor showed; mbi advances only on rows
             ' with a path, so markers go to non-empty rows in order.
-            For J As Integer = startrow To startrow + EditWindow.numberofblocks
+            For J As Integer = startrow To startrow + EditWindow.numberofblocks - 1
                 ' Nothing compares equal to "" here, so rows with an empty cell are skipped too.
                 If Not PlaylistControl1.PlaylistWindow.Rows(J).Cells("AudioPath").Value = "" Then 'if row has an item then write markers
                     Dim newduration As Double

@@ -19,7 +19,8 @@ Public Class HistoryWindow
     End Sub
 
     Sub SetRowHeight(points As Integer)
-        DataGridView1.RowTemplate.Height = Form1.fsize * 2
+        ' Mono draws a cell's text only in a row some 5 px taller than the font's line.
+        DataGridView1.RowTemplate.Height = Math.Max(Form1.fsize * 2, DataGridView1.RowsDefaultCellStyle.Font.Height + 5)
     End Sub
 
     Private Sub DataGridView1_MouseDown(sender As Object, e As MouseEventArgs) Handles DataGridView1.MouseDown

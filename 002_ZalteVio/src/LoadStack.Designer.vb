@@ -94,7 +94,7 @@ Partial Class LoadStack
         'StackNamesBindingSource
         '
         Me.StackNamesBindingSource.DataMember = "StackNames"
-        Me.StackNamesBindingSource.DataSource = Me.PlayoutDataSet1BindingSource
+        Me.StackNamesBindingSource.DataSource = Me.PlayoutDataSet1
         '
         'PlayoutDataSet1BindingSource
         '

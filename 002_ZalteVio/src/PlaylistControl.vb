@@ -177,7 +177,8 @@ Partial Public Class PlaylistControl
     End Sub
 
     Private Sub PlaylistWindow_DragEnter(ByVal sender As Object, ByVal e As DragEventArgs) Handles PlaylistWindow.DragEnter
-        If e.Data.GetDataPresent(DataFormats.Text) Then
+        'a direct file brings a path, which has no place on the playlist; the other sources bring an audio id
+        If e.Data.GetDataPresent(DataFormats.Text) And Form1.dragdropsource <> "DirectPlay" Then
             e.Effect = DragDropEffects.Copy
         Else
             e.Effect = DragDropEffects.None
@@ -237,8 +238,7 @@ Partial Public Class PlaylistControl
         'Edit Segue: the selected row and the ones after it, at most 4, go to the segue editor; Form1.saveedits writes them back
         If PlaylistWindow.SelectedRows.Count = 0 Then Exit Sub
         Dim startrow As Integer = PlaylistWindow.SelectedRows(0).Index
-        EditWindow.numberofblocks = Math.Min(4, PlaylistWindow.Rows.Count - 1 - startrow)
-        If EditWindow.numberofblocks < 1 Then Exit Sub
+        EditWindow.numberofblocks = Math.Min(4, PlaylistWindow.Rows.Count - startrow)
         EditWindow.FirstID = PlaylistWindow.Rows(startrow).Cells("AudioID").Value
         For i As Integer = 1 To EditWindow.numberofblocks
             Dim row As DataGridViewRow = PlaylistWindow.Rows(startrow + i - 1)

@@ -2,7 +2,8 @@ Option Explicit On
 Public Class DayPsrtControl
     Public Event DaypartChanged()
     Private Sub UserControl1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        HourGrid.Rows.Add(24)
+        ' A dialog that is shown again loads its controls again; the 24 hours are made once.
+        If HourGrid.Rows.Count = 0 Then HourGrid.Rows.Add(24)
         ClearGrid()
         HourGrid.ClearSelection()
     End Sub

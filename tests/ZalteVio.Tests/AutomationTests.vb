@@ -277,11 +277,14 @@ Public Class AutomationTests
         End Try
     End Sub
 
+    ' The player stays running, as the real one does; a second press finds it and starts no other.
     <Fact>
-    Public Sub AnEventButton010StartsTheStreamingPlayerWithTheStream()
+    Public Sub AnEventButton010StartsTheStreamingPlayerWithTheStreamOnce()
         Dim token As String = Guid.NewGuid().ToString("N")
         Dim output As String = IO.Path.Combine(IO.Path.GetTempPath(), "zv" & token & ".txt")
-        Dim player As String = Script(output)
+        Dim player As String = IO.Path.Combine(Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "zv" & token)).FullName, "StreamingPlayer.exe")
+        File.WriteAllText(player, "#!/bin/sh" & vbLf & "echo ""$@"" >> " & output & vbLf & "sleep 60" & vbLf)
+        Process.Start("chmod", "+x " & player).WaitForExit()
         Dim saved As String = CStr(Setting("PathToStreamingPlayer"))
         Sql("INSERT INTO EventsUserDef (description, AltText, AltText2) VALUES ('010{http://127.0.0.1:8000/live}', @p0, '')", token)
         Dim eventid As Integer = CInt(Sql("SELECT id FROM EventsUserDef WHERE AltText = @p0", token))
@@ -295,14 +298,45 @@ Public Class AutomationTests
                             Dim button As Control = Part(box, "ButtonPanel").Controls(0)
                             Click(button.Controls("Button1"))
                             Assert.True(WaitFor(Function() File.Exists(output) AndAlso File.ReadAllText(output) <> ""))
+                            Click(button.Controls("Button1"))
+                            WaitFor(Function() False, 2)
                         End Sub)
             Assert.Equal("URL=http://127.0.0.1:8000/live", File.ReadAllText(output).Trim())
         Finally
+            Process.Start("pkill", "-f " & player).WaitForExit()
             SetSetting("PathToStreamingPlayer", saved)
             Sql("DELETE FROM ButtonBoxDetails WHERE MemberOfPage = @p0", page)
             Sql("DELETE FROM EventsUserDef WHERE id = @p0", eventid)
             File.Delete(output)
-            File.Delete(player)
+            Directory.Delete(IO.Path.GetDirectoryName(player), True)
+        End Try
+    End Sub
+
+    ' In live assist a 004 ends sequencing: the item after it waits at the top, even right after another event.
+    <Fact>
+    Public Sub AnEvent004AfterAnotherEventStopsTheSequenceBeforeTheNextItem()
+        Dim token As String = Guid.NewGuid().ToString("N")
+        Dim wave As String = SilentWave()
+        Dim id As Integer = AddAudio(wave, "Next " & token, "Music")
+        Dim rows As Integer() = {AddPlaylistRow(TestHour, 1, 0, "012 fade out the web player", "Fade " & token, "Event"),
+            AddPlaylistRow(TestHour, 2, 0, "004 stop", "Stop " & token, "Event"), AddPlaylistRow(TestHour, 3, id, wave, "Next " & token)}
+        Try
+            OnOwnThread(Sub()
+                            Dim main As Object = Started()
+                            Part(main, "PlaylistControl1").FillPlaylistHour(TestHour, 0)
+                            Dim deck As Object = Part(main, "Player1")
+                            CType(Part(deck, "SeqButton"), Button).PerformClick()
+                            CType(Part(deck, "PlayButton"), Button).PerformClick()
+                            Assert.Equal({"Next " & token}, Grid(main).Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("Artist").Value)))
+                            Assert.False(CBool(deck.SequenceState))
+                            Assert.NotEqual("Playing", CStr(deck.playingstate))
+                        End Sub)
+        Finally
+            For Each row As Integer In rows
+                Sql("DELETE FROM Playlist WHERE ID = @p0", row)
+            Next
+            Sql("DELETE FROM Audio WHERE ID = @p0", id)
+            File.Delete(wave)
         End Try
     End Sub
 
@@ -483,12 +517,14 @@ Public Class AutomationTests
         End Try
     End Sub
 
+    ' The editor takes the selected row and the three after it; the fifth row keeps its marker.
     <Fact>
     Public Sub EditSegueWritesTheMarkersBackToThePlaylist()
         Dim token As String = Guid.NewGuid().ToString("N")
         Dim waves As String() = {SilentWave(20), SilentWave(20)}
         Dim ids As Integer() = {AddAudio(waves(0), "Segue A " & token, "Music", 20), AddAudio(waves(1), "Segue B " & token, "Music", 20)}
-        Dim rows As Integer() = {AddPlaylistRow(TestHour, 1, ids(0), waves(0), "Segue A " & token, "Audio", 20), AddPlaylistRow(TestHour.AddSeconds(20), 2, ids(1), waves(1), "Segue B " & token, "Audio", 20)}
+        Dim rows As Integer() = Enumerable.Range(0, 5).Select(Function(i) AddPlaylistRow(TestHour.AddSeconds(20 * i), i + 1, ids(i Mod 2), waves(i Mod 2), "Segue " & token, "Audio", 20)).ToArray()
+        Sql("UPDATE Playlist SET NextMarker = 18 WHERE ID = @p0", rows(4))
         Try
             OnOwnThread(Sub()
                             Dim main As Object = Started()
@@ -501,13 +537,17 @@ Public Class AutomationTests
                             Dim editor As Form = DefaultForm("EditWindow")
                             Dim markers As Double() = editor.GetType().GetField("nextmarkers").GetValue(editor)
                             markers(1) = 18500
+                            Assert.Equal(4, CInt(editor.GetType().GetField("numberofblocks").GetValue(editor)))
                             editor.Close()
                             Assert.Equal(18.5, CDbl(Grid(main).Rows(0).Cells("Nextmarker").Value))
                             Assert.Equal("00:18.50", Grid(main).Rows(0).Cells("DurationDisplay").Value)
+                            Assert.Equal("00:18.00", Grid(main).Rows(4).Cells("DurationDisplay").Value)
                         End Sub)
         Finally
+            For Each row As Integer In rows
+                Sql("DELETE FROM Playlist WHERE ID = @p0", row)
+            Next
             For i As Integer = 0 To 1
-                Sql("DELETE FROM Playlist WHERE ID = @p0", rows(i))
                 Sql("DELETE FROM Audio WHERE ID = @p0", ids(i))
                 File.Delete(waves(i))
             Next

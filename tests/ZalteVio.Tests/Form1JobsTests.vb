@@ -330,6 +330,91 @@ Public Class Form1JobsTests
     End Sub
 
     <Fact>
+    Public Sub AFileFromDirectFilesIsRefusedByThePlaylist()
+        Dim grid As DataGridView = zv.Ui(Function() CType(RunningZalteVio.Part(zv.F("PlaylistControl1"), "PlaylistWindow"), DataGridView))
+        Dim effect As DragDropEffects = zv.Ui(Function()
+                                                  zv.Main.GetType().GetField("dragdropsource", RunningZalteVio.Flags).SetValue(zv.Main, "DirectPlay")
+                                                  Dim enter As New DragEventArgs(New DataObject(zv.Wave), 0, 10, 10, DragDropEffects.Copy, DragDropEffects.None)
+                                                  GetType(Control).GetMethod("OnDragEnter", RunningZalteVio.Flags).Invoke(grid, {enter})
+                                                  Return enter.Effect
+                                              End Function)
+        Assert.Equal(DragDropEffects.None, effect)
+    End Sub
+
+    ' As a row written from outside the suite: AutoStop left out.
+    <Fact>
+    Public Sub AnAudioRowWithoutAutoStopIsLoadedWithTheLibrary()
+        Dim artist As String = "Outside " & Guid.NewGuid().ToString("N")
+        RunningZalteVio.Sql("INSERT INTO Audio (AudioPath, Artist, Title, Category) VALUES ('/tmp/outside.wav', @p0, 'Row', 'Music')", artist)
+        Dim id As Integer = CInt(RunningZalteVio.Sql("SELECT ID FROM Audio WHERE Artist = @p0", artist))
+        Try
+            zv.Run(Sub() CObj(zv.Main).FillAudioTable(False))
+            Assert.True(zv.Ui(Function() CObj(zv.Main).audiotable.Rows.Find(id) IsNot Nothing))
+        Finally
+            RunningZalteVio.Sql("DELETE FROM Audio WHERE ID = @p0", id)
+        End Try
+    End Sub
+
+    ' The file list's Edit Audio... opens the dialog on the item; OK writes its category and hours. The
+    ' second opening loads the dialog's controls again.
+    <Fact>
+    Public Sub EditAudioFromTheFileListSavesTheItemsCategoryAndDayparting()
+        Dim artist As String = "Edit " & Guid.NewGuid().ToString("N")
+        Dim hours As String = New String("0"c, 24) & New String("1"c, 144)
+        RunningZalteVio.Sql("INSERT INTO Audio (AudioPath, Artist, Title, Duration, PlayStartTime, Intro, Next, Category, DisplayTime, ReplayGain, DisabledInAuto, DateValidFrom, DateValidTo, Dayparting) " &
+            "VALUES (@p0, @p1, 'Song', 30, 0, 0, 28, 'Fillers', '00:00:30', 0, 0, @p2, @p3, @p4)", zv.Wave, artist, New Date(2000, 1, 1), New Date(2099, 1, 1), hours)
+        Dim id As Integer = CInt(RunningZalteVio.Sql("SELECT ID FROM Audio WHERE Artist = @p0", artist))
+        Dim list As Object = zv.F("FileListControl1")
+        Dim dialog As Form = zv.Ui(Function() RunningZalteVio.DefaultForm("EditAudio"))
+        Try
+            zv.Run(Sub()
+                       list.fillaudio()
+                       Dim grid As DataGridView = RunningZalteVio.Part(list, "DataGridAudio")
+                       grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow).Single(Function(r) CInt(r.Cells("ID").Value) = id).Cells("Artist")
+                   End Sub)
+            For opening As Integer = 1 To 2
+                zv.Run(Sub() RunningZalteVio.Part(dialog, "AudioArtistTxt").Text = "")
+                zv.Main.BeginInvoke(New Action(Sub() CType(RunningZalteVio.Part(list, "EditAudioMenuItem"), ToolStripMenuItem).PerformClick()))
+                zv.Wait(Function() dialog.Visible AndAlso RunningZalteVio.Part(dialog, "AudioArtistTxt").Text = artist, "the dialog shows the item")
+                Assert.Equal("Fillers", zv.Ui(Function() CStr(RunningZalteVio.Part(dialog, "CatagoryCombo").Text)))
+                zv.Run(Sub() RunningZalteVio.Part(dialog, "OK_Button").PerformClick())
+                zv.Wait(Function() Not dialog.Visible, "the dialog closed")
+                Assert.Equal("Fillers", CStr(RunningZalteVio.Sql("SELECT Category FROM Audio WHERE ID = @p0", id)))
+                Assert.Equal(hours, CStr(RunningZalteVio.Sql("SELECT Dayparting FROM Audio WHERE ID = @p0", id)))
+            Next
+        Finally
+            RunningZalteVio.Sql("DELETE FROM Audio WHERE ID = @p0", id)
+        End Try
+    End Sub
+
+    ' Insert Stack on the playlist's menu: the user picks the stack by name and presses OK.
+    <Fact>
+    Public Sub InsertStackPutsTheChosenStackAtTheSelectedRow()
+        Dim name As String = "Stack " & Guid.NewGuid().ToString("N")
+        RunningZalteVio.Sql("INSERT INTO StackNames (Name) VALUES (@p0)", name)
+        Dim stack As Integer = CInt(RunningZalteVio.Sql("SELECT ID FROM StackNames WHERE Name = @p0", name))
+        RunningZalteVio.Sql("INSERT INTO StackDetails (MemberOfStack, PositionInStack, AudioID) VALUES (@p0, 1, @p1)", stack, zv.AudioID)
+        Try
+            zv.QueueItem()
+            Dim playlist As Object = zv.F("PlaylistControl1")
+            Dim grid As DataGridView = zv.Ui(Function() CType(RunningZalteVio.Part(playlist, "PlaylistWindow"), DataGridView))
+            zv.Run(Sub() grid.Rows(0).Selected = True)
+            zv.Main.BeginInvoke(New Action(Sub() CType(RunningZalteVio.Part(playlist, "InsertStackToolStripMenuItem"), ToolStripMenuItem).PerformClick()))
+            Dim dialog As Form = zv.Ui(Function() RunningZalteVio.DefaultForm("LoadStack"))
+            zv.Wait(Function() dialog.Visible, "the stack dialog shown")
+            zv.Run(Sub()
+                       Dim combo As ComboBox = RunningZalteVio.Part(dialog, "Combo_SelectedStack")
+                       combo.SelectedIndex = combo.FindStringExact(name)
+                       RunningZalteVio.Part(dialog, "OK_Button").PerformClick()
+                   End Sub)
+            zv.Wait(Function() grid.Rows.Count = 2, "the stack inserted")
+        Finally
+            RunningZalteVio.Sql("DELETE FROM StackDetails WHERE MemberOfStack = @p0", stack)
+            RunningZalteVio.Sql("DELETE FROM StackNames WHERE ID = @p0", stack)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub AnInstantFileOverUdpPlaysOnDeck4AndItsDumpGoesToTheHistory()
         RunningZalteVio.SendUdp("INSTANTFILE {" & Path.GetFileNameWithoutExtension(zv.Wave) & "}")
         zv.Wait(Function() zv.Deck(4).playingstate = "Playing", "deck 4 playing")
