@@ -45,6 +45,20 @@ Public Class Form1Tests
         Return answered
     End Function
 
+    ' Hands the control a window message as the mouse or keyboard would.
+    Private Shared Sub Send(ByVal control As Control, ByVal msg As Integer, ByVal wParam As Integer, ByVal lParam As Integer)
+        Dim wndProc = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        wndProc.Invoke(control, {Message.Create(control.Handle, msg, New IntPtr(wParam), New IntPtr(lParam))})
+    End Sub
+
+    ' Types the keys into the control: a key-down then a character message each.
+    Private Shared Sub Type(ByVal control As Control, ByVal keys As String)
+        For Each key As Char In keys
+            Send(control, &H100, AscW(Char.ToUpper(key)), 0)
+            Send(control, &H102, AscW(key), 0)
+        Next
+    End Sub
+
     ' Shows the main form logged in as the seeded administrator, on the given tab.
     Private Shared Function OpenAsAdmin(ByVal tab As String) As Form1
         Dim f As New Form1()
@@ -200,6 +214,25 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub ThemeNameAddedOnANewLineWithTheEnterKeyIsANameOfItsOwn()
+        Dim before = Sql("SELECT Value FROM EXTERNALUPDATE WHERE Variable = 'Names_Tempo'")
+        Sql("UPDATE EXTERNALUPDATE SET Value = 'Slow|Fast' WHERE Variable = 'Names_Tempo'")
+        Try
+            Using f = OpenAsAdmin("Tab_Settings")
+                Assert.True(Answering(Sub(d)
+                                          Dim box = Find(Of TextBox)(d, "TextBox_TempoNames")
+                                          box.Select(box.TextLength, 0)
+                                          Type(box, vbCr & "Medium")
+                                          Find(Of Button)(d, "OK_Button").PerformClick()
+                                      End Sub, Sub() Find(Of Button)(f, "Button_SetTempoThemes").PerformClick()))
+                Assert.Equal("Slow|Fast|Medium", f.GetExternalString("Names_Tempo"))
+            End Using
+        Finally
+            Sql("UPDATE EXTERNALUPDATE SET Value = @p0 WHERE Variable = 'Names_Tempo'", before)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ClockLineAttributesAreSavedThroughTheDialog()
         Dim clock As Integer = New Random().Next(100000, 999999)
         Dim before = Sql("SELECT Value FROM EXTERNALUPDATE WHERE Variable = 'Names_Tempo'")
@@ -224,6 +257,7 @@ Public Class Form1Tests
             Sql("UPDATE EXTERNALUPDATE SET Value = @p0 WHERE Variable = 'Names_Tempo'", before)
         End Try
     End Sub
+
     <Fact>
     Public Sub ClockChartHasASliceALineSizedByTheTimeToTheNextLine()
         Dim clock As Integer = New Random().Next(100000, 999999)
