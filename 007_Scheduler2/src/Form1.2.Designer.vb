@@ -33,7 +33,7 @@ Partial Class Form1
     Friend WithEvents Tab_AdvertClusters As System.Windows.Forms.TabPage
     Friend WithEvents But_RemoveTime As System.Windows.Forms.Button
     Friend WithEvents But_AddTime As System.Windows.Forms.Button
-    Friend WithEvents AddAdTimeTextbox As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents AddAdTimeTextbox As System.Windows.Forms.TextBox
     Friend WithEvents ClusterDetails As gListviewControl.gListView
     Friend WithEvents FileListControl1 As Scheduler_2.FileListControl
     Friend WithEvents But_Save As System.Windows.Forms.Button

@@ -52,7 +52,7 @@ Partial Class Form1
         Me.Label4 = New System.Windows.Forms.Label()
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
         Me.AdClusterTimes = New gListviewControl.gListView()
-        Me.AddAdTimeTextbox = New System.Windows.Forms.MaskedTextBox()
+        Me.AddAdTimeTextbox = New System.Windows.Forms.TextBox()
         Me.But_AddTime = New System.Windows.Forms.Button()
         Me.But_RemoveTime = New System.Windows.Forms.Button()
         Me.groupbox1 = New System.Windows.Forms.GroupBox()
@@ -678,12 +678,10 @@ Partial Class Form1
         Me.AdClusterTimes.View = System.Windows.Forms.View.Details
         'AddAdTimeTextbox
         Me.AddAdTimeTextbox.Location = New System.Drawing.Point(114, 301)
-        Me.AddAdTimeTextbox.Mask = "00:00"
         Me.AddAdTimeTextbox.Name = "AddAdTimeTextbox"
         Me.AddAdTimeTextbox.Size = New System.Drawing.Size(100, 20)
         Me.AddAdTimeTextbox.TabIndex = 4
         Me.AddAdTimeTextbox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.AddAdTimeTextbox.ValidatingType = GetType(Date)
         'But_AddTime
         Me.But_AddTime.BackColor = System.Drawing.SystemColors.Control
         Me.But_AddTime.Location = New System.Drawing.Point(6, 299)

@@ -99,7 +99,7 @@ Public Class Form1Tests
         Dim time As String = New Random().Next(0, 24).ToString("00") & ":" & New Random().Next(0, 60).ToString("00")
         Try
             Using f = OpenAsAdmin("Tab_AdvertClusters")
-                Find(Of MaskedTextBox)(f, "AddAdTimeTextbox").Text = time
+                Find(Of TextBox)(f, "AddAdTimeTextbox").Text = time
                 Find(Of Button)(f, "But_AddTime").PerformClick()
                 Dim details = Find(Of ListView)(f, "ClusterDetails")
                 Dim drop = GetType(Control).GetMethod("OnDragDrop", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
@@ -119,6 +119,25 @@ Public Class Form1Tests
             End Using
         Finally
             Sql("DELETE FROM Audio WHERE ID IN (@p0, @p1)", first, second)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ClusterTimeTypedIntoItsBoxIsAdded()
+        Dim time As String = New Random().Next(0, 24).ToString("00") & ":" & New Random().Next(0, 60).ToString("00")
+        Try
+            Using f = OpenAsAdmin("Tab_AdvertClusters")
+                Dim box = Find(Of TextBox)(f, "AddAdTimeTextbox")
+                ' A click in the middle of the box, then the time typed.
+                Dim middle As Integer = (box.Height \ 2) << 16 Or (box.Width \ 2)
+                Send(box, &H201, 1, middle)
+                Send(box, &H202, 0, middle)
+                Type(box, time)
+                Assert.False(Answering(Sub(d) d.Close(), Sub() Find(Of Button)(f, "But_AddTime").PerformClick()))
+                Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM AdvertClusterTimes WHERE ClusterTime = @p0", time)))
+            End Using
+        Finally
+            Sql("DELETE FROM AdvertClusterTimes WHERE ClusterTime = @p0", time)
         End Try
     End Sub
 
