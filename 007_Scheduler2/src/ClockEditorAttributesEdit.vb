@@ -1,6 +1,10 @@
 Public Class ClockEditorAttributesEdit
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
+        ' Under Mono the up-down box can take the first edit typed after it rewrote its own text for its
+        ' own and never parse it (it shows 7, its Value stays 0), so the position is taken from the text
+        ' the box shows, within its limits.
+        NumericUpDown_Chart.Value = Math.Max(NumericUpDown_Chart.Minimum, Math.Min(NumericUpDown_Chart.Maximum, CDec(Val(NumericUpDown_Chart.Text))))
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub
@@ -32,6 +36,7 @@ Public Class ClockEditorAttributesEdit
             If detail.StartsWith("Mood3") Then ComboBox_Mood3.Text = detail.Remove(0, 6)
             If detail.StartsWith("Year3") Then ComboBox_Year3.Text = detail.Remove(0, 6)
 
+            If detail.StartsWith("EndingType") Then ComboBox_EndType.Text = detail.Remove(0, 11)
             If detail.StartsWith("ChartType") Then ComboBox_Chart.Text = detail.Remove(0, 10)
             ' The value must lie within the control's range, 0 to 100 by default since the
             ' designer sets no limits, or the assignment throws.

@@ -277,6 +277,44 @@ Public Class Form1Tests
         End Try
     End Sub
 
+    ' Adds a clock whose one line insertLine inserts (@p0 the clock, @p1 a time), answers the line's
+    ' attributes dialog with answer (if any) and OK, and gives the line's XML as saved.
+    Private Shared Function EditedAttributes(ByVal insertLine As String, Optional ByVal answer As Action(Of Form) = Nothing) As Object
+        Dim clock As Integer = New Random().Next(100000, 999999)
+        Sql("INSERT INTO SchedulerClockList ([Clock Name], ClockID) VALUES (@p0, @p1)", "Clock " & clock, clock)
+        Try
+            Dim line = Sql(insertLine & "; SELECT SCOPE_IDENTITY()", clock, New Date(1900, 1, 1))
+            Using f = OpenAsAdmin("Tab_ClockEditor")
+                Dim editor = Find(Of ClockEditor)(f, "ClockEditor1")
+                Find(Of ComboBox)(editor, "ComboBox_Clock").SelectedValue = clock
+                Assert.True(Answering(Sub(d)
+                                          answer?.Invoke(d)
+                                          Find(Of Button)(d, "OK_Button").PerformClick()
+                                      End Sub, Sub() Find(Of Button)(editor, "Button_Attributes").PerformClick()))
+            End Using
+            Return Sql("SELECT XML FROM SchedulerClock WHERE ID = @p0", line)
+        Finally
+            Sql("DELETE FROM SchedulerClock WHERE MemberOfClock = @p0", clock)
+            Sql("DELETE FROM SchedulerClockList WHERE ClockID = @p0", clock)
+        End Try
+    End Function
+
+    <Fact>
+    Public Sub ClockLineKeepsItsEndTypeWhenItsAttributesAreOpenedAgain()
+        Assert.Equal("|EndingType=Fade", EditedAttributes("INSERT INTO SchedulerClock (Type, ClockTime, MemberOfClock, XML) VALUES ('Category', @p1, @p0, '|EndingType=Fade')"))
+    End Sub
+
+    <Fact>
+    Public Sub ClockLineKeepsAChartPositionTypedIntoItsBox()
+        Assert.Equal("|ChartType=Exactly|ChartPos=7|ChartOptional=False", EditedAttributes("INSERT INTO SchedulerClock (Type, ClockTime, MemberOfClock) VALUES ('Category', @p1, @p0)",
+            Sub(d)
+                Find(Of ComboBox)(d, "ComboBox_Chart").SelectedItem = "Exactly"
+                Dim box = Find(Of NumericUpDown)(d, "NumericUpDown_Chart").Controls.OfType(Of TextBox)().Single()
+                box.SelectAll()
+                Type(box, "7")
+            End Sub))
+    End Sub
+
     <Fact>
     Public Sub ClockChartHasASliceALineSizedByTheTimeToTheNextLine()
         Dim clock As Integer = New Random().Next(100000, 999999)
