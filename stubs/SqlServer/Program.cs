@@ -5,6 +5,7 @@
 // Usage: SqlServer [port=1433] [database file=playout.db] [schema file=database/playout.sql]
 using System;
 using System.Collections.Generic;
+using System.Globalization;
 using System.IO;
 using System.Net;
 using System.Net.Sockets;
@@ -63,6 +64,8 @@ namespace SqlServerStandIn
             Conn.Open();
             // SQL Server's default collation compares text without regard to case or trailing blanks.
             Conn.CreateCollation("CI", (a, b) => string.Compare(a.TrimEnd(' '), b.TrimEnd(' '), StringComparison.OrdinalIgnoreCase));
+            // It compares datetimes by value, so "2026-12-15 10:00" and "2026-12-15 10:00:00.000" are one time.
+            Conn.CreateCollation("DT", (a, b) => DateTime.TryParse(a, CultureInfo.InvariantCulture, DateTimeStyles.None, out var x) && DateTime.TryParse(b, CultureInfo.InvariantCulture, DateTimeStyles.None, out var y) ? x.CompareTo(y) : string.CompareOrdinal(a, b));
             if (!isNew) return;
             try
             {

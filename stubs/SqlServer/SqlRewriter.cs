@@ -1,7 +1,8 @@
 // Part of the SQL Server stand-in: turns the T-SQL that ZalteVio and Scheduler2 send into SQLite's dialect.
 // Handled: [brackets], dbo. prefixes, N'…' strings, @parameters in any case, GETDATE(), NEWID(),
 // SCOPE_IDENTITY(), TOP n [PERCENT], INSERT … VALUES without a column list, and CREATE TABLE with
-// IDENTITY columns and SQL Server's column types (kept as the declared type, so results carry them).
+// IDENTITY columns and SQL Server's column types (kept as the declared type, so results carry them; text
+// columns compare as SQL Server's default collation does, date columns by value).
 using System;
 using System.Collections.Generic;
 using System.Globalization;
@@ -158,6 +159,7 @@ namespace SqlServerStandIn
                         }
                         o.Append(type);
                         if (TextTypes.Contains(k.Text)) o.Append(" COLLATE CI");
+                        else if (type.Contains("date")) o.Append(" COLLATE DT");
                         break;
                     case K.Word when ddl && identityColumn && k.Is("PRIMARY") && i + 1 < t.Count && t[i + 1].Is("KEY"):
                         o.Append("PRIMARY KEY AUTOINCREMENT"); i++; identityColumn = false; break;

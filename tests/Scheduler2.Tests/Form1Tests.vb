@@ -316,6 +316,12 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub ClockLineWrittenByPlainSqlTakesItsAttributes()
+        Assert.Equal("|EndingType=End", EditedAttributes("INSERT INTO SchedulerClock (Type, ClockTime, MemberOfClock) VALUES ('Category', '1900-01-01 00:15:00', @p0)",
+            Sub(d) Find(Of ComboBox)(d, "ComboBox_EndType").Text = "End"))
+    End Sub
+
+    <Fact>
     Public Sub ClockChartHasASliceALineSizedByTheTimeToTheNextLine()
         Dim clock As Integer = New Random().Next(100000, 999999)
         Sql("INSERT INTO SchedulerClockList ([Clock Name], ClockID) VALUES (@p0, @p1)", "Clock " & clock, clock)
