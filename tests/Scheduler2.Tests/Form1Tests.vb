@@ -45,6 +45,20 @@ Public Class Form1Tests
         Return answered
     End Function
 
+    ' Hands the control a window message as the mouse or keyboard would.
+    Private Shared Sub Send(ByVal control As Control, ByVal msg As Integer, ByVal wParam As Integer, ByVal lParam As Integer)
+        Dim wndProc = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        wndProc.Invoke(control, {Message.Create(control.Handle, msg, New IntPtr(wParam), New IntPtr(lParam))})
+    End Sub
+
+    ' Types the keys into the control: a key-down then a character message each.
+    Private Shared Sub Type(ByVal control As Control, ByVal keys As String)
+        For Each key As Char In keys
+            Send(control, &H100, AscW(Char.ToUpper(key)), 0)
+            Send(control, &H102, AscW(key), 0)
+        Next
+    End Sub
+
     ' Shows the main form logged in as the seeded administrator, on the given tab.
     Private Shared Function OpenAsAdmin(ByVal tab As String) As Form1
         Dim f As New Form1()
@@ -85,7 +99,7 @@ Public Class Form1Tests
         Dim time As String = New Random().Next(0, 24).ToString("00") & ":" & New Random().Next(0, 60).ToString("00")
         Try
             Using f = OpenAsAdmin("Tab_AdvertClusters")
-                Find(Of MaskedTextBox)(f, "AddAdTimeTextbox").Text = time
+                Find(Of TextBox)(f, "AddAdTimeTextbox").Text = time
                 Find(Of Button)(f, "But_AddTime").PerformClick()
                 Dim details = Find(Of ListView)(f, "ClusterDetails")
                 Dim drop = GetType(Control).GetMethod("OnDragDrop", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
@@ -105,6 +119,25 @@ Public Class Form1Tests
             End Using
         Finally
             Sql("DELETE FROM Audio WHERE ID IN (@p0, @p1)", first, second)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ClusterTimeTypedIntoItsBoxIsAdded()
+        Dim time As String = New Random().Next(0, 24).ToString("00") & ":" & New Random().Next(0, 60).ToString("00")
+        Try
+            Using f = OpenAsAdmin("Tab_AdvertClusters")
+                Dim box = Find(Of TextBox)(f, "AddAdTimeTextbox")
+                ' A click in the middle of the box, then the time typed.
+                Dim middle As Integer = (box.Height \ 2) << 16 Or (box.Width \ 2)
+                Send(box, &H201, 1, middle)
+                Send(box, &H202, 0, middle)
+                Type(box, time)
+                Assert.False(Answering(Sub(d) d.Close(), Sub() Find(Of Button)(f, "But_AddTime").PerformClick()))
+                Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM AdvertClusterTimes WHERE ClusterTime = @p0", time)))
+            End Using
+        Finally
+            Sql("DELETE FROM AdvertClusterTimes WHERE ClusterTime = @p0", time)
         End Try
     End Sub
 
@@ -200,6 +233,25 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub ThemeNameAddedOnANewLineWithTheEnterKeyIsANameOfItsOwn()
+        Dim before = Sql("SELECT Value FROM EXTERNALUPDATE WHERE Variable = 'Names_Tempo'")
+        Sql("UPDATE EXTERNALUPDATE SET Value = 'Slow|Fast' WHERE Variable = 'Names_Tempo'")
+        Try
+            Using f = OpenAsAdmin("Tab_Settings")
+                Assert.True(Answering(Sub(d)
+                                          Dim box = Find(Of TextBox)(d, "TextBox_TempoNames")
+                                          box.Select(box.TextLength, 0)
+                                          Type(box, vbCr & "Medium")
+                                          Find(Of Button)(d, "OK_Button").PerformClick()
+                                      End Sub, Sub() Find(Of Button)(f, "Button_SetTempoThemes").PerformClick()))
+                Assert.Equal("Slow|Fast|Medium", f.GetExternalString("Names_Tempo"))
+            End Using
+        Finally
+            Sql("UPDATE EXTERNALUPDATE SET Value = @p0 WHERE Variable = 'Names_Tempo'", before)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ClockLineAttributesAreSavedThroughTheDialog()
         Dim clock As Integer = New Random().Next(100000, 999999)
         Dim before = Sql("SELECT Value FROM EXTERNALUPDATE WHERE Variable = 'Names_Tempo'")
@@ -224,6 +276,51 @@ Public Class Form1Tests
             Sql("UPDATE EXTERNALUPDATE SET Value = @p0 WHERE Variable = 'Names_Tempo'", before)
         End Try
     End Sub
+
+    ' Adds a clock whose one line insertLine inserts (@p0 the clock, @p1 a time), answers the line's
+    ' attributes dialog with answer (if any) and OK, and gives the line's XML as saved.
+    Private Shared Function EditedAttributes(ByVal insertLine As String, Optional ByVal answer As Action(Of Form) = Nothing) As Object
+        Dim clock As Integer = New Random().Next(100000, 999999)
+        Sql("INSERT INTO SchedulerClockList ([Clock Name], ClockID) VALUES (@p0, @p1)", "Clock " & clock, clock)
+        Try
+            Dim line = Sql(insertLine & "; SELECT SCOPE_IDENTITY()", clock, New Date(1900, 1, 1))
+            Using f = OpenAsAdmin("Tab_ClockEditor")
+                Dim editor = Find(Of ClockEditor)(f, "ClockEditor1")
+                Find(Of ComboBox)(editor, "ComboBox_Clock").SelectedValue = clock
+                Assert.True(Answering(Sub(d)
+                                          answer?.Invoke(d)
+                                          Find(Of Button)(d, "OK_Button").PerformClick()
+                                      End Sub, Sub() Find(Of Button)(editor, "Button_Attributes").PerformClick()))
+            End Using
+            Return Sql("SELECT XML FROM SchedulerClock WHERE ID = @p0", line)
+        Finally
+            Sql("DELETE FROM SchedulerClock WHERE MemberOfClock = @p0", clock)
+            Sql("DELETE FROM SchedulerClockList WHERE ClockID = @p0", clock)
+        End Try
+    End Function
+
+    <Fact>
+    Public Sub ClockLineKeepsItsEndTypeWhenItsAttributesAreOpenedAgain()
+        Assert.Equal("|EndingType=Fade", EditedAttributes("INSERT INTO SchedulerClock (Type, ClockTime, MemberOfClock, XML) VALUES ('Category', @p1, @p0, '|EndingType=Fade')"))
+    End Sub
+
+    <Fact>
+    Public Sub ClockLineKeepsAChartPositionTypedIntoItsBox()
+        Assert.Equal("|ChartType=Exactly|ChartPos=7|ChartOptional=False", EditedAttributes("INSERT INTO SchedulerClock (Type, ClockTime, MemberOfClock) VALUES ('Category', @p1, @p0)",
+            Sub(d)
+                Find(Of ComboBox)(d, "ComboBox_Chart").SelectedItem = "Exactly"
+                Dim box = Find(Of NumericUpDown)(d, "NumericUpDown_Chart").Controls.OfType(Of TextBox)().Single()
+                box.SelectAll()
+                Type(box, "7")
+            End Sub))
+    End Sub
+
+    <Fact>
+    Public Sub ClockLineWrittenByPlainSqlTakesItsAttributes()
+        Assert.Equal("|EndingType=End", EditedAttributes("INSERT INTO SchedulerClock (Type, ClockTime, MemberOfClock) VALUES ('Category', '1900-01-01 00:15:00', @p0)",
+            Sub(d) Find(Of ComboBox)(d, "ComboBox_EndType").Text = "End"))
+    End Sub
+
     <Fact>
     Public Sub ClockChartHasASliceALineSizedByTheTimeToTheNextLine()
         Dim clock As Integer = New Random().Next(100000, 999999)
