@@ -72,8 +72,9 @@ Public Class DayPsrtControl
             Dim iHour As Integer
 
             ' Any character other than "0" turns an hour on. Past 168 characters Cells(7) throws,
-            ' and the catch resets the whole grid to on. A shorter string leaves the remaining
-            ' hours as they were. No DaypartChanged is raised here.
+            ' and the catch resets the whole grid to on. The hours a shorter (or empty) string
+            ' leaves out stay on. No DaypartChanged is raised here.
+            ClearGrid()
             For Each TestChar As Char In HourString
                 If TestChar = "0" Then
                     HourGrid.Rows(iHour).Cells(iDay).Style.BackColor = Color.Red

@@ -201,4 +201,18 @@ Public Class Form1Tests
         Assert.Equal(1, Grid().Rows.Count)
         Assert.Empty(otherDialogs)
     End Sub
+
+    <Fact>
+    Public Sub AFileWithoutDaypartingSelectedAfterOneWithHoursOffIsSavedWithAllHoursOn()
+        Dim tags As New CyvazoMetadata.MetaData
+        tags.Writemetadata(Path.Combine(inbox, "one.wav"), New CyvazoMetadata.MetaData.FileDetails With {.DaypartInfo = New String("0"c, 168)})
+        Scan()
+        SelectRow("one.wav")
+        SelectRow("two.wav")
+        Click("But_Save")
+        Scan()
+
+        Assert.Equal(New String("1"c, 168), Row("two.wav").Cells(16).Value)
+        Assert.Empty(otherDialogs)
+    End Sub
 End Class
