@@ -110,6 +110,16 @@ Public Class DayPsrtControl
 
     End Sub
 
+    ' Mono's DataGridView raises neither CellMouseClick for the top-left corner nor RowHeaderMouseClick,
+    ' only MouseClick; Windows raises them itself.
+    Private Sub HourGrid_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles HourGrid.MouseClick
+        If Type.GetType("Mono.Runtime") Is Nothing Then Exit Sub
+        Dim hit As DataGridView.HitTestInfo = HourGrid.HitTest(e.X, e.Y)
+        Dim args As New DataGridViewCellMouseEventArgs(hit.ColumnIndex, hit.RowIndex, e.X, e.Y, e)
+        If hit.Type = DataGridViewHitTestType.TopLeftHeader Then HourGrid_CellMouseClick(sender, args)
+        If hit.Type = DataGridViewHitTestType.RowHeader Then HourGrid_RowHeaderMouseClick(sender, args)
+    End Sub
+
     Private Sub HourGrid_RowHeaderMouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles HourGrid.RowHeaderMouseClick
         If e.Button = Windows.Forms.MouseButtons.Left And e.RowIndex >= 0 Then
             ' Each cell is inverted on its own, so a mixed row stays mixed.

@@ -1,3 +1,4 @@
+Imports System.Reflection
 Imports DaypartVisual
 Imports Xunit
 
@@ -29,5 +30,23 @@ Public Class DaypartStringTests
         Assert.Equal(New String("0"c, 168), grid.GetDaypartString())
         grid.SetDayPartString(New String("0"c, 169))
         Assert.Equal(New String("1"c, 168), grid.GetDaypartString())
+    End Sub
+
+    ' A left click as the window system delivers it to the grid: button down, then up, at x, y.
+    Private Shared Sub ClickAt(hours As DataGridView, x As Integer, y As Integer)
+        For Each msg As Integer In {&H201, &H202}
+            GetType(Control).GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(hours, New Object() {Message.Create(hours.Handle, msg, New IntPtr(If(msg = &H201, 1, 0)), New IntPtr(y << 16 Or x))})
+            Application.DoEvents()
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub ACornerClickTurnsAllOffAndARowHeaderClickInvertsThatHourOnEveryDay()
+        Dim grid = ShownGrid()
+        Dim hours = CType(grid.Controls("HourGrid"), DataGridView)
+        ClickAt(hours, 5, 5)
+        Assert.Equal(New String("0"c, 168), grid.GetDaypartString())
+        ClickAt(hours, 5, hours.GetRowDisplayRectangle(3, False).Y + 5)
+        Assert.Equal(String.Concat(Enumerable.Repeat("0001" & New String("0"c, 20), 7)), grid.GetDaypartString())
     End Sub
 End Class
