@@ -92,6 +92,8 @@ Public Class DayPsrtControl
         Catch
             ClearGrid()
         End Try
+        ' Mono's grid does not repaint a cell when its style changes; Windows' does.
+        HourGrid.Invalidate()
     End Sub
 
     ''' <summary>

@@ -209,6 +209,12 @@ Public Class Form1Tests
         Scan()
         SelectRow("one.wav")
         SelectRow("two.wav")
+        ' What the screen shows of hour 01 on Tuesday.
+        Dim hours = CType(Find(Of DaypartVisual.DayPsrtControl)("DayPsrtControl1").Controls("HourGrid"), DataGridView)
+        Dim cell = hours.RectangleToScreen(hours.GetCellDisplayRectangle(1, 1, False))
+        Dim shot As New Bitmap(1, 1)
+        Graphics.FromImage(shot).CopyFromScreen(cell.X + 5, cell.Y + 5, 0, 0, shot.Size)
+        Assert.Equal(Color.LimeGreen.ToArgb(), shot.GetPixel(0, 0).ToArgb())
         Click("But_Save")
         Scan()
 
