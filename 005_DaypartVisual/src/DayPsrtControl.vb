@@ -73,8 +73,9 @@ Public Class DayPsrtControl
             Dim iHour As Integer
 
             ' Any character other than "0" turns an hour on. Past 168 characters Cells(7) throws,
-            ' and the catch resets the whole grid to on. A shorter string leaves the remaining
-            ' hours as they were. No DaypartChanged is raised here.
+            ' and the catch resets the whole grid to on. The hours a shorter (or empty) string
+            ' leaves out stay on. No DaypartChanged is raised here.
+            ClearGrid()
             For Each TestChar As Char In HourString
                 If TestChar = "0" Then
                     HourGrid.Rows(iHour).Cells(iDay).Style.BackColor = Color.Red
@@ -92,6 +93,8 @@ Public Class DayPsrtControl
         Catch
             ClearGrid()
         End Try
+        ' Mono's grid does not repaint a cell when its style changes; Windows' does.
+        HourGrid.Invalidate()
     End Sub
 
     ''' <summary>
@@ -108,6 +111,16 @@ Public Class DayPsrtControl
     End Sub
     Private Sub HourGrid_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles HourGrid.CellContentClick
 
+    End Sub
+
+    ' Mono's DataGridView raises neither CellMouseClick for the top-left corner nor RowHeaderMouseClick,
+    ' only MouseClick; Windows raises them itself.
+    Private Sub HourGrid_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles HourGrid.MouseClick
+        If Type.GetType("Mono.Runtime") Is Nothing Then Exit Sub
+        Dim hit As DataGridView.HitTestInfo = HourGrid.HitTest(e.X, e.Y)
+        Dim args As New DataGridViewCellMouseEventArgs(hit.ColumnIndex, hit.RowIndex, e.X, e.Y, e)
+        If hit.Type = DataGridViewHitTestType.TopLeftHeader Then HourGrid_CellMouseClick(sender, args)
+        If hit.Type = DataGridViewHitTestType.RowHeader Then HourGrid_RowHeaderMouseClick(sender, args)
     End Sub
 
     Private Sub HourGrid_RowHeaderMouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles HourGrid.RowHeaderMouseClick

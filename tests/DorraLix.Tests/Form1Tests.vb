@@ -201,4 +201,24 @@ Public Class Form1Tests
         Assert.Equal(1, Grid().Rows.Count)
         Assert.Empty(otherDialogs)
     End Sub
+
+    <Fact>
+    Public Sub AFileWithoutDaypartingSelectedAfterOneWithHoursOffIsSavedWithAllHoursOn()
+        Dim tags As New CyvazoMetadata.MetaData
+        tags.Writemetadata(Path.Combine(inbox, "one.wav"), New CyvazoMetadata.MetaData.FileDetails With {.DaypartInfo = New String("0"c, 168)})
+        Scan()
+        SelectRow("one.wav")
+        SelectRow("two.wav")
+        ' What the screen shows of hour 01 on Tuesday.
+        Dim hours = CType(Find(Of DaypartVisual.DayPsrtControl)("DayPsrtControl1").Controls("HourGrid"), DataGridView)
+        Dim cell = hours.RectangleToScreen(hours.GetCellDisplayRectangle(1, 1, False))
+        Dim shot As New Bitmap(1, 1)
+        Graphics.FromImage(shot).CopyFromScreen(cell.X + 5, cell.Y + 5, 0, 0, shot.Size)
+        Assert.Equal(Color.LimeGreen.ToArgb(), shot.GetPixel(0, 0).ToArgb())
+        Click("But_Save")
+        Scan()
+
+        Assert.Equal(New String("1"c, 168), Row("two.wav").Cells(16).Value)
+        Assert.Empty(otherDialogs)
+    End Sub
 End Class
