@@ -86,6 +86,15 @@ Public Class AutomationTests
         Return main
     End Function
 
+    ' The hour's playlist on the started form; deck 1 set to sequence, then PLAY on the empty deck.
+    Private Shared Function Deck1Sequencing(ByVal main As Object, ByVal hour As Date) As Object
+        Part(main, "PlaylistControl1").FillPlaylistHour(hour, 0)
+        Dim deck As Object = Part(main, "Player1")
+        CType(Part(deck, "SeqButton"), Button).PerformClick()
+        CType(Part(deck, "PlayButton"), Button).PerformClick()
+        Return deck
+    End Function
+
     ' Mono's Windows Forms hands every background worker's completion to the thread that made the
     ' process's first control (and puts its context on each thread that makes a control). The
     ' program has one UI thread; each test has its own, so here the completions come back to the
@@ -217,13 +226,8 @@ Public Class AutomationTests
         Try
             OnOwnThread(Sub()
                             Dim main As Object = Started()
-                            Part(main, "PlaylistControl1").FillPlaylistHour(TestHour, 0)
                             Click(Part(main, "But_OnAir"))
-
-                            ' Deck 1 set to sequence, then PLAY on the empty deck.
-                            Dim deck As Object = Part(main, "Player1")
-                            CType(Part(deck, "SeqButton"), Button).PerformClick()
-                            CType(Part(deck, "PlayButton"), Button).PerformClick()
+                            Dim deck As Object = Deck1Sequencing(main, TestHour)
                             Assert.Equal(ids(0), deck.playerinfo(0).AudioID)
                             Assert.Equal(1, Grid(main).Rows.Count)
 
@@ -323,10 +327,7 @@ Public Class AutomationTests
         Try
             OnOwnThread(Sub()
                             Dim main As Object = Started()
-                            Part(main, "PlaylistControl1").FillPlaylistHour(TestHour, 0)
-                            Dim deck As Object = Part(main, "Player1")
-                            CType(Part(deck, "SeqButton"), Button).PerformClick()
-                            CType(Part(deck, "PlayButton"), Button).PerformClick()
+                            Dim deck As Object = Deck1Sequencing(main, TestHour)
                             Assert.Equal({"Next " & token}, Grid(main).Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("Artist").Value)))
                             Assert.False(CBool(deck.SequenceState))
                             Assert.NotEqual("Playing", CStr(deck.playingstate))
@@ -376,10 +377,7 @@ Public Class AutomationTests
         Try
             OnOwnThread(Sub()
                             Dim main As Object = Started()
-                            Part(main, "PlaylistControl1").FillPlaylistHour(hour, 0)
-                            Dim deck As Object = Part(main, "Player1")
-                            CType(Part(deck, "SeqButton"), Button).PerformClick()
-                            CType(Part(deck, "PlayButton"), Button).PerformClick()
+                            Dim deck As Object = Deck1Sequencing(main, hour)
                             CType(Part(Part(main, "PushButtonControl1"), "But_Auto"), Button).PerformClick()
                             Assert.True(CBool(Part(main, "AutoMode")))
 
@@ -492,10 +490,7 @@ Public Class AutomationTests
         Try
             OnOwnThread(Sub()
                             Dim main As Object = Started()
-                            Part(main, "PlaylistControl1").FillPlaylistHour(hour, 0)
-                            Dim deck As Object = Part(main, "Player1")
-                            CType(Part(deck, "SeqButton"), Button).PerformClick()
-                            CType(Part(deck, "PlayButton"), Button).PerformClick()
+                            Dim deck As Object = Deck1Sequencing(main, hour)
                             CType(Part(Part(main, "PushButtonControl1"), "But_Auto"), Button).PerformClick()
 
                             ' The five-minute mark: the marker is timed so that B ends at the exact time.
