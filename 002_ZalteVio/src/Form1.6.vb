@@ -101,12 +101,12 @@ Partial Public Class Form1
                         'remove this row from the playlist
                         If AutoMode = False Then
                             players(playernumber).SequenceState = False
-                        End If
-                        If FromPlaylist = True And AutoMode = False Then
-                            ' Row 0 is the event's own row, dropped once it has been handled; the
-                            ' load stops here, as after a load that finds 004 next.
-                            PlaylistControl1.PlaylistWindow.Rows.RemoveAt(0)
-                            Return True
+                            If FromPlaylist = True Then
+                                ' Row 0 is the event's own row, dropped once it has been handled; the
+                                ' load stops here, as after a load that finds 004 next.
+                                PlaylistControl1.PlaylistWindow.Rows.RemoveAt(0)
+                                Return True
+                            End If
                         End If
                     End If
 
