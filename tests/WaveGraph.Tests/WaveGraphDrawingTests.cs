@@ -51,4 +51,11 @@ public class WaveGraphDrawingTests
         Assert.Equal(Color.Blue.ToArgb(), column[2]);
         Assert.Equal(Color.Blue.ToArgb(), column[37]);
     }
+
+    [Fact]
+    public void SilenceDrawsAFlatLineAcrossTheMiddle()
+    {
+        var bmp = OnParent(new int[100]).PaintToBitmap();
+        Assert.Equal(Color.Green.ToArgb(), bmp.GetPixel(50, 20).ToArgb());
+    }
 }
