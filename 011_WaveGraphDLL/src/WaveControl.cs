@@ -166,7 +166,7 @@ namespace WaveGraphDLL
                 // Vertical scale maps the largest distance from the average onto half the height;
                 // e.g. height 100 with max deviation 50 gives 1.0. A flat wave (all samples equal
                 // the average) uses a divisor of one.
-                double scaleFactor = (double)(Math.Floor(wcr.Height / 2.0)) / Math.Max(1, wave.Max(i => Math.Abs(i - WaveAverage)));
+                double scaleFactor = Math.Floor(wcr.Height / 2.0) / Math.Max(1, wave.Max(i => Math.Abs(i - WaveAverage)));
                 // Samples per pixel column; e.g. 800 samples across 400 pixels gives 2.0, so each
                 // column covers two samples.
                 double step = (double)wave.Length / (wcr.Width + 1);
