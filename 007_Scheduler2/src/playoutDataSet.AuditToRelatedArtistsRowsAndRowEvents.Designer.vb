@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-''' After piece 15: the end of CollectionsRow, the remaining row classes and the row event argument classes.
-
 Partial Public Class playoutDataSet
     Inherits Global.System.Data.DataSet
     

@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-''' Gap between piece 14 and piece 15: the end of AudioRow, the row classes up to the start of SchedulerClockRow.
-
 Partial Public Class playoutDataSet
     Inherits Global.System.Data.DataSet
     

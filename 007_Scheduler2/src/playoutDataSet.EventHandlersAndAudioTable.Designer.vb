@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-''' Gap between piece 1 and piece 2: the end of the DataSet class and the start of AudioDataTable.
-
 Partial Public Class playoutDataSet
     Inherits Global.System.Data.DataSet
     

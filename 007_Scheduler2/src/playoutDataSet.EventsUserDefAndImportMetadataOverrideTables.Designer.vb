@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-''' Gap between piece 10 and piece 11: EventsUserDefDataTable, and the constructors and columns of ImportMetadataOverrideDataTable.
-
 Partial Public Class playoutDataSet
     Inherits Global.System.Data.DataSet
     

@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-''' Gap between piece 5 and piece 6: PlaylistDataTable.
-
 Partial Public Class playoutDataSet
     Inherits Global.System.Data.DataSet
     

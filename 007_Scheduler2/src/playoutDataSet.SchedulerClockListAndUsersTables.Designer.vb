@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-''' Gap between piece 7 and piece 8: the end of SchedulerClockListDataTable and the start of UsersDataTable.
-
 Partial Public Class playoutDataSet
     Inherits Global.System.Data.DataSet
     
