@@ -108,23 +108,23 @@ Public Class EditWindow
             panelpoint.Y += 40
         Next
 
-        Dim bob2 As Integer
-        bob2 = 1
-        Dim i2 As Double
-        i2 = offset
-        Dim t2 As Integer
-        t2 = offset
+        Dim blockindex As Integer
+        blockindex = 1
+        Dim previousX As Double
+        previousX = offset
+        Dim markeroffset As Integer
+        markeroffset = offset
 
         For Each block As WaveGraphDLL.WaveGraph In blockcollection
 
             ' Markers are stored one index below the block. Entry k holds the gap in ms between
             ' block k and block k+1, at 100 ms per pixel: blocks at X 0 and 420 give
             ' nextmarkers(1) = 42000.
-            nextmarkers(bob2 - 1) = ((block.Location.X - i2) * 100) + t2
-            i2 = block.Location.X
-            bob2 += 1
-            If bob2 = 3 Then
-                t2 = 0
+            nextmarkers(blockindex - 1) = ((block.Location.X - previousX) * 100) + markeroffset
+            previousX = block.Location.X
+            blockindex += 1
+            If blockindex = 3 Then
+                markeroffset = 0
             End If
 
         Next
@@ -255,16 +255,16 @@ Public Class EditWindow
             PlayAll.BackColor = Color.Red
             PlayAll.Text = "Stop Audition"
 
-            Dim bob As Integer
-            bob = 0
+            Dim blockindex As Integer
+            blockindex = 0
             minX = 1000000
             For Each block As WaveGraphDLL.WaveGraph In blockcollection
-                If bob >= 1 Then
+                If blockindex >= 1 Then
                     ' 30 px is the 3 s pre-roll at 100 ms per pixel.
                     If block.Left - 30 < minX Then minX = block.Left - 30
                 End If
 
-                bob = bob + 1
+                blockindex = blockindex + 1
 
             Next
 

@@ -62,10 +62,10 @@ Partial Public Class Form1
       ' The HD panel is given the new state before MicLive flips, so panel and flag end up the
       ' same.
       If HD = True Then
-        Dim mama As HDPanel
+        Dim panel As HDPanel
 
-        mama = CType(Me.Controls("HDPanel1"), HDPanel)
-        mama.SetMicLive(Not MicLive)
+        panel = CType(Me.Controls("HDPanel1"), HDPanel)
+        panel.SetMicLive(Not MicLive)
 
       End If
 
