@@ -97,7 +97,7 @@ Partial Public Class Form1
 
     Private Sub GetAudioPathSubstitutions()
         Dim getpath As New SqlClient.SqlCommand
-        Dim thecon As New SqlClient.SqlConnection
+        Using thecon As New SqlClient.SqlConnection
         thecon.ConnectionString = My.Settings.PlayoutConnectionString
         thecon.Open()
         getpath.Connection = thecon
@@ -107,6 +107,7 @@ Partial Public Class Form1
         filesearch = getpath.ExecuteScalar
         getpath.CommandText = "Select Value from EXTERNALUPDATE where Variable = 'AudioSubstitutionPath'"
         filereplace = getpath.ExecuteScalar
+        End Using
 
         If filesearch <> "" Then
             WriteLog("File path search set by SQL to :" & filesearch)
@@ -122,7 +123,8 @@ Partial Public Class Form1
         If IO.File.Exists(My.Application.Info.DirectoryPath & "\audiopath.ini") Then
 
             Dim sr As New IO.StreamReader(My.Application.Info.DirectoryPath & "\audiopath.ini")
-            Dim b As String = sr.ReadToEnd
+            Dim b As String = sr.ReadToEnd.TrimEnd(ControlChars.Cr, ControlChars.Lf)
+            sr.Close()
             Dim words As String() = b.Split(New Char() {"|"c})
 
             ' The file must contain exactly one '|', e.g. "A|B" gives search "A" and replace "B".
@@ -142,7 +144,7 @@ Partial Public Class Form1
 
     Private Function ReturnGenreNameFromID(ByVal ID As Integer)
         Dim cmd As New SqlClient.SqlCommand
-        Dim genrecon As New SqlClient.SqlConnection
+        Using genrecon As New SqlClient.SqlConnection
         genrecon.ConnectionString = My.Settings.PlayoutConnectionString
         genrecon.Open()
         cmd.Connection = genrecon
@@ -150,6 +152,7 @@ Partial Public Class Form1
         cmd.Parameters.AddWithValue("@id", ID)
         ' ExecuteScalar returns Nothing when no genre has this id.
         Return cmd.ExecuteScalar
+        End Using
     End Function
 
     Private Sub TimerDebounce_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerDebounce.Tick
@@ -516,11 +519,10 @@ Partial Public Class Form1
                     WatchdogCounter = WatchdogCounter + 1
                     WriteLog("Watchdog counter now :" & WatchdogCounter)
                     ' Four ticks in a row with an unchanged play position request the next track;
-                    ' the counter then restarts from zero.
+                    ' the counter keeps counting, so a continued stall reaches eight.
                     If WatchdogCounter = 4 Then
                         WriteLog("*****WATCHDOG STARTED NEXT TRACK*******")
                         StartNextTrack = True
-                        WatchdogCounter = 0
                     End If
 
                     If WatchdogCounter = 8 Then
@@ -568,7 +570,7 @@ Partial Public Class Form1
                 If Not (trackrecord Is Nothing) Then
                     Dim path As String = trackrecord("AudioPath").ToString
                     ' Path substitution is applied before the file is checked and copied.
-                    path = path.Replace(filesearch, filereplace)
+                    If Not String.IsNullOrEmpty(filesearch) Then path = path.Replace(filesearch, filereplace)
                     cachelist.Add(GetFullName(path))
                     ' "Cache" is a relative path, resolved against the current directory.
                     If Not IO.Directory.Exists("Cache") Then IO.Directory.CreateDirectory("Cache")

@@ -281,6 +281,32 @@ Public Class AutomationTests
         End Try
     End Sub
 
+    ' audiopath.ini beside the program, saved with a line end as editors do, points the decks at the
+    ' library's new folder.
+    <Fact>
+    Public Sub TheAudiopathFileLetsDeck1PlayFromTheLibrarysNewFolder()
+        Dim token As String = Guid.NewGuid().ToString("N")
+        Dim wave As String = SilentWave()
+        Dim stored As String = "/zvlibrary" & token & "/" & IO.Path.GetFileName(wave)
+        Dim id As Integer = AddAudio(stored, "Moved " & token, "Music")
+        Dim row As Integer = AddPlaylistRow(TestHour, 1, id, stored, "Moved " & token)
+        Dim ini As String = IO.Path.Combine(IO.Path.GetDirectoryName(Asm.Location), "audiopath.ini")
+        File.WriteAllText(ini, "/zvlibrary" & token & "|" & IO.Path.GetDirectoryName(wave) & vbCrLf)
+        Try
+            OnOwnThread(Sub()
+                            Dim deck As Object = Deck1Sequencing(Started(), TestHour)
+                            Assert.Equal(id, deck.playerinfo(0).AudioID)
+                            deck.stopall()
+                        End Sub)
+        Finally
+            File.Delete(ini)
+            Sql("DELETE FROM AuditTransactions WHERE AudioID = @p0", id)
+            Sql("DELETE FROM Playlist WHERE ID = @p0", row)
+            Sql("DELETE FROM Audio WHERE ID = @p0", id)
+            File.Delete(wave)
+        End Try
+    End Sub
+
     ' The player stays running, as the real one does; a second press finds it and starts no other.
     <Fact>
     Public Sub AnEventButton010StartsTheStreamingPlayerWithTheStreamOnce()
