@@ -102,6 +102,7 @@ Public Class BigButtonBox
                 buttons(index1).ButtonFilePath = 0
                 buttons(index1).ButtonIsAnotherPage = False
                 buttons(index1).ButtonIsCollection = False
+                buttons(index1).ButtonIsEvent = False
                 buttons(index1).ButtonBackColour = Color.Black
                 buttons(index1).ButtonForeColour = Color.White
                 buttons(index1).buttondisplaytime = ""
@@ -113,15 +114,18 @@ Public Class BigButtonBox
         ' already been cleared.
         Dim PlayoutConn As New SqlConnection(My.Settings.PlayoutConnectionString)
         Dim PLayoutDataAdapter As New SqlDataAdapter
-        PlayoutConn.Open()
-
-        Dim PlayoutCommand As New SqlCommand("select * from bigbuttonboxdetails where memberofpage = @pageid", PlayoutConn)
-        PlayoutCommand.Parameters.Add("@pageid", SqlDbType.Int)
-        PlayoutCommand.Parameters("@pageid").Value = PageID
-        PLayoutDataAdapter.SelectCommand = PlayoutCommand
         Dim PlayoutTable As New DataTable
-        PLayoutDataAdapter.Fill(PlayoutTable)
-        PlayoutConn.Close()
+        Try
+            PlayoutConn.Open()
+
+            Dim PlayoutCommand As New SqlCommand("select * from bigbuttonboxdetails where memberofpage = @pageid", PlayoutConn)
+            PlayoutCommand.Parameters.Add("@pageid", SqlDbType.Int)
+            PlayoutCommand.Parameters("@pageid").Value = PageID
+            PLayoutDataAdapter.SelectCommand = PlayoutCommand
+            PLayoutDataAdapter.Fill(PlayoutTable)
+        Finally
+            PlayoutConn.Dispose()
+        End Try
         For Each PlayoutRow As DataRow In PlayoutTable.Rows
 
             ' For a page link, AudioID holds the target page id rather than an audio item, so no
@@ -243,7 +247,7 @@ Public Class BigButtonBox
                     ButtonConfig.RadButEvent.Checked = True
                     ' Events are stored as -(n + 1000000), and x - x*2 negates x, so -1000042
                     ' gives 42. The arithmetic is evaluated before the & joins it to "E".
-                    ButtonConfig.ComboBox_Events.SelectedIndex = ButtonConfig.ComboBox_Events.FindString("E" & CInt(buttons(index1).buttonfilepath) - CInt(buttons(index1).buttonfilepath) * 2 - 1000000)
+                    ButtonConfig.ComboBox_Events.SelectedIndex = ButtonConfig.ComboBox_Events.FindString("E" & (CInt(buttons(index1).buttonfilepath) - CInt(buttons(index1).buttonfilepath) * 2 - 1000000).ToString("000"))
                     ButtonConfig.GridButton1.ButtonIsEvent = True
                 End If
                 'set button collection details
@@ -304,6 +308,7 @@ Public Class BigButtonBox
         buttons(ButtonPosition).buttonforecolour = ButtonConfig.GridButton1.ButtonForeColour
 
         buttons(ButtonPosition).ButtonIsCollection = ButtonConfig.GridButton1.ButtonIsCollection
+        buttons(ButtonPosition).ButtonIsEvent = ButtonConfig.RadButEvent.Checked
 
         If ButtonConfig.RadButEvent.Checked = True Then
             ' The first character of the combo text is dropped and the next three characters are
@@ -324,6 +329,7 @@ Public Class BigButtonBox
 
         Dim PlayoutConn As New SqlConnection(My.Settings.PlayoutConnectionString)
         Dim PLayoutDataAdapter As New SqlDataAdapter
+        Try
         PlayoutConn.Open()
         Dim PlayoutCommand As New SqlCommand
         PlayoutCommand.Connection = PlayoutConn
@@ -347,7 +353,9 @@ Public Class BigButtonBox
             PlayoutCommand.CommandText = "INSERT INTO BigButtonBoxDetails VALUES (@memberofpage, @positiononpage, @audioid, @buttontext, @isanotherpage, @backcolour, @forecolour)"
             PlayoutCommand.ExecuteNonQuery()
         End If
-        PlayoutConn.Close()
+        Finally
+            PlayoutConn.Dispose()
+        End Try
     End Sub
     ''' <summary>
     ''' This runs on every move step and saves the position that Load restores.
