@@ -35,6 +35,7 @@ Public Class ButtonMakeNewPage
             If ButtonCombo.SelectedValue > 1 Then
                 If ButtonConfig.BigButton Then
                     Dim SCon As New SqlConnection(My.Settings.PlayoutConnectionString)
+                    Try
                     SCon.Open()
                     ' A page's own buttons are removed first, then the links to it, then its name
                     ' row. If a step fails, the page stays listed and the delete can be run again.
@@ -48,10 +49,13 @@ Public Class ButtonMakeNewPage
                     dcmd1.Parameters.AddWithValue("@mop", ButtonCombo.SelectedValue)
                     dcmd1.ExecuteNonQuery()
 
-                    SCon.Close()
+                    Finally
+                        SCon.Close()
+                    End Try
                     Me.BigButtonBoxNamesTableAdapter.Delete(ButtonCombo.SelectedValue)
                 Else
                     Dim SCon As New SqlConnection(My.Settings.PlayoutConnectionString)
+                    Try
                     SCon.Open()
                     Dim dcmd As New SqlCommand("DELETE FROM ButtonBoxDetails where MemberOfPage = @mop", SCon)
                     dcmd.Parameters.AddWithValue("@mop", ButtonCombo.SelectedValue)
@@ -61,7 +65,9 @@ Public Class ButtonMakeNewPage
                     dcmd1.Parameters.AddWithValue("@mop", ButtonCombo.SelectedValue)
                     dcmd1.ExecuteNonQuery()
 
-                    SCon.Close()
+                    Finally
+                        SCon.Close()
+                    End Try
                     Me.ButtonBoxNamesTableAdapter.Delete(ButtonCombo.SelectedValue)
 
                 End If
