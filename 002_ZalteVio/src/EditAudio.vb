@@ -43,6 +43,7 @@ Public Class EditAudio
         cmd.Parameters.AddWithValue("@Disabledinauto", DisabledFlag)
         cmd.Parameters.AddWithValue("@ID", AudioID)
         cmd.ExecuteScalar()
+        con.Close()
         ' This refreshes the main form's copy of this one row after the update.
         Form1.FillAudioTable_SpecificID(AudioID)
         Form1.SetExternalUpdate()
@@ -175,8 +176,9 @@ Public Class EditAudio
 
     ''' <summary>
     ''' The category's PlayLevel is a percentage and each offset step adds 2.5%. The result is
-    ''' clamped to 0.1–1.0; for example, level 80 with offset 2 gives 0.8 + 0.05 = 0.85. The
-    ''' category must exist in the Catagories table, which ReloadData fills before any call here.
+    ''' clamped to 0.1–1.0; for example, level 80 with offset 2 gives 0.8 + 0.05 = 0.85. A
+    ''' category missing from the Catagories table, which ReloadData fills before any call here,
+    ''' gives 0.8, the level the main window plays such an item at.
     ''' </summary>
     Private Function GetPlayLevel(ByVal Category As String, ByVal OffsetLevel As Decimal)
         Dim FoundLevel As Double = 0 'Default at 0
@@ -184,6 +186,7 @@ Public Class EditAudio
         'Fetch catagory. returns percentage.
         Dim catrow As PlayoutDataSet.CatagoriesRow
         catrow = Me.PlayoutDataSet.Catagories.FindByCatagories(Category)
+        If catrow Is Nothing Then Return 0.8
 
         Dim OriginalLevel As Double = catrow.PlayLevel
 
