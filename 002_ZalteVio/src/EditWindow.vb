@@ -65,8 +65,10 @@ Public Class EditWindow
             waveformpath = Replace(waveformpath, Form1.filesearch, Form1.filereplace, 1, -1, CompareMethod.Text)
             If IO.File.Exists(waveformpath) Then
 
-                Dim sr As New IO.StreamReader(waveformpath)
-                Dim source As String = sr.ReadToEnd
+                Dim source As String
+                Using sr As New IO.StreamReader(waveformpath)
+                    source = sr.ReadToEnd
+                End Using
                 Dim sourcearray() As Char = {","}
                 Dim sourceLines() As String = source.Split(sourcearray)
 
@@ -321,8 +323,9 @@ Public Class EditWindow
     Function GetExtension(ByVal Full As String) As String
         Dim Pos As Integer
         ' IndexOf from each start index going backwards, so the first hit is the last dot. A path
-        ' with no dot, or an empty one, gives "".
+        ' with no dot in its file name, or an empty one, gives "".
         For i As Integer = Full.Length - 1 To 0 Step -1
+            If Full.Substring(i, 1) = "\" OrElse Full.Substring(i, 1) = "/" Then Return ""
             Pos = Full.IndexOf(".", i)
             If Pos > -1 Then
                 Return Full.Substring(Pos)
