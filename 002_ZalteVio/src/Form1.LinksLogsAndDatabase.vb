@@ -139,7 +139,7 @@ Partial Public Class Form1
             End If
 
         Catch ex As Exception
-
+            WriteLog("Error processing UDP command " & data & " : " & ex.Message)
         End Try
         ProcessExtGPI(data)
     End Sub
@@ -314,6 +314,7 @@ Partial Public Class Form1
         cmd = New SqlCommand("update audio set datelastplayed = getdate() where id = @id", conn)
         cmd.Parameters.AddWithValue("@ID", ID)
         cmd.ExecuteNonQuery()
+        conn.Close()
         AudioSourceRow = audiotable.Rows.Find(ID)
         AudioSourceRow.Item("DateLastPlayed") = Now
         WriteLog("Updated ID " & ID & " DatePlayed field")
@@ -331,6 +332,7 @@ Partial Public Class Form1
         cmd = New SqlCommand("update Playlist set Completed = 'Played' where id = @id", conn)
         cmd.Parameters.AddWithValue("@ID", ID)
         cmd.ExecuteNonQuery()
+        conn.Close()
 
     End Sub
 
@@ -357,6 +359,7 @@ Partial Public Class Form1
         cmd.CommandText = "Select Value from EXTERNALUPDATE where Variable = @v"
         cmd.Parameters.AddWithValue("@v", Name)
         Dim r As String = cmd.ExecuteScalar
+        conn.Close()
 
         If r = "" Then Return defaultvalue Else Return r
     End Function
