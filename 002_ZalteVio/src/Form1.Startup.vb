@@ -58,6 +58,7 @@ Partial Public Class Form1
         'HD overall
 
         HD = My.Settings.EnableHD
+        GreyLook = My.Settings.EnableGreyLook
 
         ' HD takes priority over widescreen, because the widescreen block below runs only when HD
         ' is off.
@@ -546,9 +547,12 @@ Partial Public Class Form1
         Dim mypicstatisticsRequest As HttpWebRequest = CType(HttpWebRequest.Create(uriPicStatistics), HttpWebRequest)
         ' A non-success HTTP status or a network error throws here. Form1_Load swallows it.
         Dim mypicstatisticsResponse As HttpWebResponse = CType(mypicstatisticsRequest.GetResponse(), HttpWebResponse)
-        Dim mypicstatisticsreader As New StreamReader(mypicstatisticsResponse.GetResponseStream)
-        Dim mypicstatics As String = mypicstatisticsreader.ReadToEnd()
-        mypicstatisticsResponse.Close()
+        Try
+            Dim mypicstatisticsreader As New StreamReader(mypicstatisticsResponse.GetResponseStream)
+            Dim mypicstatics As String = mypicstatisticsreader.ReadToEnd()
+        Finally
+            mypicstatisticsResponse.Close()
+        End Try
 
     End Sub
 
