@@ -79,7 +79,7 @@ Partial Public Class Form1
                             End If
                         End If
                         'if playlist count >1 and the audio item is an intro sweeper or has intro sweeper set to true then find the item in the audiolibrary and then set the AudioNext value
-                        If PlaylistControl1.PlaylistWindow.Rows.Count > 1 And (tempaudiorow("Category").ToString.StartsWith("Intro Sweeper") Or introsweeper = True) Then
+                        If PlaylistControl1.PlaylistWindow.Rows.Count > playlistrow + 1 And (tempaudiorow("Category").ToString.StartsWith("Intro Sweeper") Or introsweeper = True) Then
                             Dim tempaudiorownext As DataRow
                             tempaudiorownext = Nothing
                             ' This reads the row after playlistrow.
@@ -179,9 +179,8 @@ Partial Public Class Form1
                     If PlaylistControl1.PlaylistWindow.Rows(playlistrow).Cells("Type").Value = "Event" And PlaylistControl1.PlaylistWindow.Rows(playlistrow).Cells("Audiopath").Value.ToString.StartsWith("EXACT") Then
                         Dim tmptime As DateTime
                         ' From the 12th character on, eight characters are read as the time and
-                        ' joined to today's date in dd/MM/yyyy. CDate parses this with the current
-                        ' culture, so that culture must read day before month.
-                        tmptime = CDate(Now.ToString("dd/MM/yyyy " + PlaylistControl1.PlaylistWindow.Rows(playlistrow).Cells("Audiopath").Value.ToString.Remove(0, 11).Substring(0, 8)))
+                        ' added to today's date, so the date part does not depend on the culture.
+                        tmptime = Date.Today.Add(CDate(PlaylistControl1.PlaylistWindow.Rows(playlistrow).Cells("Audiopath").Value.ToString.Remove(0, 11).Substring(0, 8)).TimeOfDay)
                         If Now < tmptime Then
                             If AutoMode = True Then
                                 ' Just after midnight, a 23:xx time built on today's date lies
@@ -376,7 +375,7 @@ directload:
             If PlaylistControl1.PlaylistWindow.Rows(0).Cells("Type").Value.ToString.Contains("Event") Then
                 Dim exacteventtime As String
                 ' Only the first three characters are compared against the codes below.
-                exacteventtime = PlaylistControl1.PlaylistWindow.Rows(playlistrow).Cells("Audiopath").Value.ToString.Substring(0, 3)
+                exacteventtime = PlaylistControl1.PlaylistWindow.Rows(0).Cells("Audiopath").Value.ToString.Substring(0, 3)
 
                 ' Code 004 stops sequencing only in manual mode. Code 006 pauses only in auto
                 ' mode.
