@@ -57,6 +57,7 @@ Partial Public Class Form1
         Dim auditcmd As New SqlCommand
         Dim newcon As New SqlConnection(My.Settings.PlayoutConnectionString)
         newcon.Open()
+        Try
         auditcmd.Connection = newcon
         auditcmd.CommandText = "INSERT INTO AuditTransactions (DateTime, EventType, WorkstationName, AudioID, Artist, Title, FaderOpen, Airstate, Duration) VALUES(@Now, @EventType, @WorkStationName, @AudioID, @Artist, @Title, @FaderOpen, @AirState, @Duration)"
         ' The stored time is Now less Duration seconds, e.g. Duration 180 at 12:03:00 stores
@@ -79,6 +80,9 @@ Partial Public Class Form1
         ' This reuses the same command and open connection with every parameter from the insert
         ' still attached; the audit insert has already run if this fails.
         auditcmd.ExecuteNonQuery()
+        Finally
+            newcon.Close()
+        End Try
     End Sub
 
 
@@ -221,9 +225,10 @@ Partial Public Class Form1
         'and a start of point of 0 and and end point of the duration specified
 
         Dim VTplaylistRow As Integer = PlaylistControl1.PlaylistWindow.SelectedRows(0).Index
-        ' Needs a row after the selected one; end1 is one less than that row's Positioninhour and
-        ' is passed when loading the item below.
-        Dim end1 As Integer = PlaylistControl1.PlaylistWindow.Rows(VTplaylistRow + 1).Cells("Positioninhour").Value - 1
+        ' When a row follows the selected one, end1 is one less than that row's Positioninhour,
+        ' otherwise 0; it is passed when loading the item below.
+        Dim end1 As Integer = 0
+        If VTplaylistRow + 1 < PlaylistControl1.PlaylistWindow.RowCount Then end1 = PlaylistControl1.PlaylistWindow.Rows(VTplaylistRow + 1).Cells("Positioninhour").Value - 1
 
         PlaylistControl1.PlaylistWindow.Rows(VTplaylistRow).Cells("NextMarker").Value = VoiceTrack.VTTrack1Next
 
@@ -248,14 +253,18 @@ Partial Public Class Form1
         Dim rw As DataRow
 
         con.Open()
-        ' The first row whose AudioPath matches is used; "%" or "_" in the path act as LIKE
-        ' wildcards, and no match makes Rows(0) throw.
-        com = New SqlCommand("SELECT * FROM Audio Where AudioPath like @Audiopath", con)
+        Try
+        ' The newest row whose AudioPath matches is used, which is the link just inserted; "%" or
+        ' "_" in the path act as LIKE wildcards, and no match makes Rows(0) throw.
+        com = New SqlCommand("SELECT * FROM Audio Where AudioPath like @Audiopath ORDER BY ID DESC", con)
         com.Parameters.Add("@Audiopath", SqlDbType.Text, 0)
         com.Parameters("@Audiopath").Value = VoiceTrack.VTPath
         da.SelectCommand = com
         tb = New DataTable
         da.Fill(tb)
+        Finally
+            con.Close()
+        End Try
         rw = tb.Rows(0)
 
         PlaylistControl1.LoadAnItemToPlaylist(rw("ID"), VTplaylistRow + 1, end1) 'we need to load the item after the voicetrack. We load it in but it wont have an out for now.
@@ -277,6 +286,7 @@ Partial Public Class Form1
         Dim ClusterId As Integer
 
         con.Open()
+        Try
         ClusterTimeCommand = New SqlCommand()
         ClusterTimeCommand.Connection = con
         ' The day column is the current culture's full day name for today, bracket-quoted with "]"
@@ -311,6 +321,9 @@ Partial Public Class Form1
                 LoadAdsCluster(ClusterAdvertResults, 0)
             End If
         End If
+        Finally
+            con.Close()
+        End Try
     End Sub
 
     Public Sub LoadAdsCluster(t As DataTable, StartingPos As Integer)
