@@ -137,8 +137,12 @@ Partial Public Class Form1
                     GoTo FinishTick
                 End If
                 counter += 1
-                If counter >= PlaylistControl1.PlaylistWindow.Rows.Count - 1 Or audiopath.Contains("BACKTIME MARKER") Then
+                If audiopath.Contains("BACKTIME MARKER") Then
                     Exit Do
+                End If
+                If counter >= PlaylistControl1.PlaylistWindow.Rows.Count Then
+                    WriteLog("There is no BTM in the playlist, therefore skipping deletion")
+                    GoTo FinishTick
                 End If
             Loop
             Do
@@ -167,6 +171,7 @@ FinishTick:
         Dim MyConnection As New SqlClient.SqlConnection(My.Settings.PlayoutConnectionString)
         Dim MyDataAdapter As New SqlClient.SqlDataAdapter
         MyConnection.Open()
+        Try
         Dim MyComNew As New SqlClient.SqlCommand
         MyComNew.Connection = MyConnection
         If Genre = "" Then
@@ -177,7 +182,9 @@ FinishTick:
         End If
         MyDataAdapter.SelectCommand = MyComNew
         MyDataAdapter.Fill(MyTable)
-        MyConnection.Close()
+        Finally
+            MyConnection.Close()
+        End Try
         If MyTable.Rows.Count > 0 Then
             Dim Rndm As New Random
             Dim times As Integer = 1
@@ -268,7 +275,7 @@ FinishTick:
         Next
     End Sub
     Private Sub performcalculations_dowork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles performcalculations.DoWork
-        GetAutoStartTime()
+        Me.Invoke(New MethodInvoker(AddressOf GetAutoStartTime))
     End Sub
     Public Sub GetAutoStartTime()
         PlaylistAutoStartTime = ""
@@ -287,7 +294,7 @@ FinishTick:
     End Sub
     Public Sub ClearToAutoStart()
         If PlaylistControl1.PlaylistWindow.Rows.Count > 0 Then
-            Do While PlaylistControl1.PlaylistWindow.Rows(0).Cells("Audiopath").Value.contains("007") And PlaylistControl1.PlaylistWindow.Rows(0).Cells("Type").Value.ToString.Contains("Event") Or PlaylistControl1.PlaylistWindow.Rows(0).Cells("Audiopath").Value.contains("EXACT") And PlaylistControl1.PlaylistWindow.Rows(0).Cells("Type").Value.ToString.Contains("Event")
+            Do While PlaylistControl1.PlaylistWindow.Rows.Count > 0 AndAlso (PlaylistControl1.PlaylistWindow.Rows(0).Cells("Audiopath").Value.contains("007") And PlaylistControl1.PlaylistWindow.Rows(0).Cells("Type").Value.ToString.Contains("Event") Or PlaylistControl1.PlaylistWindow.Rows(0).Cells("Audiopath").Value.contains("EXACT") And PlaylistControl1.PlaylistWindow.Rows(0).Cells("Type").Value.ToString.Contains("Event"))
                 PlaylistControl1.PlaylistWindow.Rows.RemoveAt(0)
             Loop
             automationpaused = False

@@ -538,6 +538,39 @@ Public Class AutomationTests
         End Try
     End Sub
 
+    ' The marker is deleted once its fade time is set; when that time comes, nothing is taken out.
+    <Fact>
+    Public Sub InAutomationAFadeTimeWhoseMarkerWasDeletedKeepsThePlaylist()
+        Dim token As String = Guid.NewGuid().ToString("N")
+        Dim wave As String = SilentWave(20)
+        Dim id As Integer = AddAudio(wave, "Keep " & token, "Music", 20)
+        Dim hour As Date = Now.Date.AddHours(Now.Hour)
+        Dim rows As Integer() = {AddPlaylistRow(hour, 1, id, wave, "Keep " & token, "Audio", 20), AddPlaylistRow(hour, 2, id, wave, "Keep " & token, "Audio", 20),
+            AddPlaylistRow(hour, 3, 0, "BACKTIME MARKER", "Backtime " & token, "Event", 0), AddPlaylistRow(hour, 4, id, wave, "Keep " & token, "Audio", 20),
+            AddPlaylistRow(hour, 5, 0, "EXACT TIME 00:00:00", "Exact " & token, "Event", 0)}
+        Try
+            OnOwnThread(Sub()
+                            Dim main As Object = Started()
+                            Deck1Sequencing(main, hour)
+                            CType(Part(Part(main, "PushButtonControl1"), "But_Auto"), Button).PerformClick()
+
+                            ' The fade is set for three seconds from now, then the marker is deleted.
+                            Grid(main).Rows(3).Cells("Audiopath").Value = "EXACT TIME " & Now.AddSeconds(23).ToString("HH:mm:ss")
+                            CType(Part(main, "TimeLbl"), Label).Text = Now.ToString("HH:") & "05:00"
+                            Grid(main).Rows.RemoveAt(1)
+                            WaitFor(Function() False, 4)
+                            Assert.Equal(3, Grid(main).Rows.Count)
+                        End Sub)
+        Finally
+            For Each row As Integer In rows
+                Sql("DELETE FROM Playlist WHERE ID = @p0", row)
+            Next
+            Sql("DELETE FROM AuditTransactions WHERE AudioID = @p0", id)
+            Sql("DELETE FROM Audio WHERE ID = @p0", id)
+            File.Delete(wave)
+        End Try
+    End Sub
+
     ' The editor takes the selected row and the three after it; the fifth row keeps its marker.
     <Fact>
     Public Sub EditSegueWritesTheMarkersBackToThePlaylist()
