@@ -41,6 +41,7 @@ Partial Public Class Form1
                         ' Only the time of day is compared, so the gap is measured against the
                         ' current clock time in whole seconds.
                         NextETMTimeSpan = NextETMTimeSpan.Subtract(New TimeSpan(Now.Hour, Now.Minute, Now.Second))
+                        If NextETMTimeSpan < TimeSpan.Zero Then NextETMTimeSpan = NextETMTimeSpan.Add(TimeSpan.FromDays(1))
                         WriteLog("FadeBacktime - There are " & NextETMTimeSpan.TotalSeconds & " until the next ETM.")
                         Exit For
                     End If
@@ -183,6 +184,8 @@ Partial Public Class Form1
         Try
             ' Reset so an earlier run's exact time is not reused when none is found now.
             CurrentBacktimeInfo.NextETMTime = ""
+            CurrentBacktimeInfo.NextETMLineNumber = 0
+            CurrentBacktimeInfo.NextBTMTime = Nothing
             If Me.PlaylistControl1.PlaylistWindow.RowCount > 0 Then
                 'the first time through this loop just looks for the next exact time radio element and saves it
                 For Each Row As DataGridViewRow In Me.PlaylistControl1.PlaylistWindow.Rows
@@ -279,7 +282,7 @@ Partial Public Class Form1
                             Next
                             CurrentBacktimeInfo.NextBTMBlockDuration = TotalDuration
 
-                            If CurrentBacktimeInfo.NextETMTime IsNot Nothing Then
+                            If Not String.IsNullOrEmpty(CurrentBacktimeInfo.NextETMTime) Then
                                 Dim BTMTime As DateTime
                                 DateTime.TryParse(CurrentBacktimeInfo.NextETMTime, BTMTime) ' Set date to original ETM Time
                                 ' The fade time is the exact time less the block length, e.g.
