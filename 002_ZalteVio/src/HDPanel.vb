@@ -48,11 +48,12 @@ Public Class HDPanel
 
         ' At 10:45:20 this gives 14:40. At 10:45:00 sec is 60 and is carried into min, giving
         ' 15:00.
-        Dim sec As Integer = 60 - Now.Second
-        Dim min As Integer = 59 - Now.Minute
+        Dim t As DateTime = Now
+        Dim sec As Integer = 60 - t.Second
+        Dim min As Integer = 59 - t.Minute
 
         ' Without this, the top of the hour would read 60:00.
-        If Now.Second = 0 And Now.Minute = 0 Then
+        If t.Second = 0 And t.Minute = 0 Then
             min = 0
             sec = 0
         End If
@@ -80,6 +81,7 @@ Public Class HDPanel
 
         ' The bitmap is 185 pixels and the centre is taken from the clock height, so the Clock box
         ' must stay square at 185 or the face is cut off or off-centre.
+        Dim oldImg As Bitmap = TMPIMG
         TMPIMG = New Bitmap(185, 185)
         Dim g As Graphics = Graphics.FromImage(TMPIMG)
 
@@ -104,7 +106,9 @@ Public Class HDPanel
         g.DrawImage(SecondP, secondX, secondY)
         g.ResetTransform()
 
+        g.Dispose()
         Clock.Image = TMPIMG
+        If oldImg IsNot Nothing Then oldImg.Dispose()
 
     End Sub
 
