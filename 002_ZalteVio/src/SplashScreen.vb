@@ -29,8 +29,8 @@ Public NotInheritable Class SplashScreen
         Dim SecondsSince1970 As Integer = BitConverter.ToInt32(b, i + 8)
         Dim dt As New DateTime(1970, 1, 1, 0, 0, 0)
         dt = dt.AddSeconds(SecondsSince1970)
-        ' Only whole hours of the local UTC offset are added, so a +5:30 zone shifts by 5 hours.
-        dt = dt.AddHours(TimeZone.CurrentTimeZone.GetUtcOffset(dt).Hours)
+        ' The full local UTC offset is added, so a +5:30 zone shifts by 5 hours and 30 minutes.
+        dt = dt.Add(TimeZone.CurrentTimeZone.GetUtcOffset(dt))
         Return dt
     End Function
 
