@@ -7,6 +7,7 @@ Module filenamehandling
         Dim i As Integer
         For j As Integer = Full.Length - 1 To 0 Step -1
             ' Scanning back, the first hit is the last dot: "a.b.mp3" gives ".mp3".
+            If Full.Substring(j, 1) = "\" OrElse Full.Substring(j, 1) = "/" Then Return ""
             i = Full.IndexOf(".", j)
             If i > -1 Then Return Full.Substring(i)
         Next
