@@ -132,9 +132,9 @@ Public Class DayPsrtControl
                 Else
                     HourGrid.Rows(e.RowIndex).Cells(col.Index).Style.BackColor = Color.Red
                 End If
-                HourGrid.ClearSelection()
-                RaiseEvent DaypartChanged()
             Next
+            HourGrid.ClearSelection()
+            RaiseEvent DaypartChanged()
         End If
     End Sub
 End Class
