@@ -18,11 +18,11 @@ Partial Public Class AudioManager
             Dim myDataSet As New DataSet
             Dim mySerializer As New XmlSerializer(myDataSet.GetType)
 
-            Dim myFileStream As New FileStream("config.xml", FileMode.Open)
+            Using myFileStream As New FileStream("config.xml", FileMode.Open)
 
 
-            myDataSet = mySerializer.Deserialize(myFileStream)
-            myFileStream.Close()
+                myDataSet = mySerializer.Deserialize(myFileStream)
+            End Using
 
             Dim Table As DataTable
             Table = myDataSet.Tables.Item(0)
@@ -89,13 +89,13 @@ Partial Public Class AudioManager
         SaveFileDialog1.FileName = "Audio.txt"
         If SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             Try
-                Dim mystream As New IO.StreamWriter(SaveFileDialog1.FileName)
-                For Each row As DataGridViewRow In DataGridView1.Rows
-                    ' Artist and title are joined by one space, e.g. "Adele" and "Hello" give
-                    ' "Adele Hello".
-                    mystream.WriteLine(row.Cells("Artist").Value & " " & row.Cells("Title").Value)
-                Next
-                mystream.Close()
+                Using mystream As New IO.StreamWriter(SaveFileDialog1.FileName)
+                    For Each row As DataGridViewRow In DataGridView1.Rows
+                        ' Artist and title are joined by one space, e.g. "Adele" and "Hello" give
+                        ' "Adele Hello".
+                        mystream.WriteLine(row.Cells("Artist").Value & " " & row.Cells("Title").Value)
+                    Next
+                End Using
             Catch ex As Exception
                 MsgBox(ex.Message)
 
