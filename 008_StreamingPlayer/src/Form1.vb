@@ -121,7 +121,7 @@ Public Class Form1
 
     Private Sub Winsock1_DataArrival(ByVal sender As Object, ByVal e As Winsock_Orcas.WinsockDataArrivalEventArgs) Handles Winsock1.DataArrival
         Dim ReceivedStr As String = Winsock1.Get(Of String)()
-        If ReceivedStr.Contains("010 - Start Web Player") = True Then
+        If ReceivedStr.Contains("010 - Start Web Player") = True AndAlso ReceivedStr.IndexOf("}", ReceivedStr.IndexOf("{") + 1) >= 0 Then
             Dim stream As String = ReceivedStr.Remove(0, ReceivedStr.IndexOf("{") + 1)
             stream = stream.Remove(stream.IndexOf("}"), stream.Length - stream.IndexOf("}"))
             PlayAudio(stream)
