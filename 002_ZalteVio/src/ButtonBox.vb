@@ -64,10 +64,13 @@ Public Class ButtonBox
         Dim PlayoutCommand As New SqlCommand("select * from ButtonBoxDetails where MemberOfPage = @pageid", PlayoutConn)
         PlayoutCommand.Parameters.Add("@pageid", SqlDbType.Int).Value = PageID
         Dim PlayoutTable As New DataTable
-        PlayoutConn.Open()
-        Dim PlayoutAdapter As New SqlDataAdapter(PlayoutCommand)
-        PlayoutAdapter.Fill(PlayoutTable)
-        PlayoutConn.Close()
+        Try
+            PlayoutConn.Open()
+            Dim PlayoutAdapter As New SqlDataAdapter(PlayoutCommand)
+            PlayoutAdapter.Fill(PlayoutTable)
+        Finally
+            PlayoutConn.Close()
+        End Try
 
         For Each PlayoutRow As DataRow In PlayoutTable.Rows
             ' A stored position beyond this box's grid (fewer columns or rows) is not shown.
@@ -183,20 +186,23 @@ Public Class ButtonBox
         If b.ButtonIsAnotherPage Then b.ButtonDisplayTime = "" Else b.ButtonDisplayTime = GetTime(b.ButtonFilePath)
 
         Dim PlayoutConn As New SqlConnection(My.Settings.PlayoutConnectionString)
-        PlayoutConn.Open()
-        Dim PlayoutCommand As New SqlCommand("UPDATE ButtonBoxDetails SET ButtonText = @buttontext, AudioID = @audioid, IsAnotherPage = @isanotherpage, BackColour = @backcolour, ForeColour = @forecolour Where MemberOfPage = @memberofpage and PositionOnPage = @positiononpage", PlayoutConn)
-        PlayoutCommand.Parameters.Add("@memberofpage", SqlDbType.Int).Value = currentpageid
-        PlayoutCommand.Parameters.Add("@positiononpage", SqlDbType.Int).Value = ButtonPosition
-        PlayoutCommand.Parameters.Add("@audioid", SqlDbType.Int).Value = b.ButtonFilePath
-        PlayoutCommand.Parameters.Add("@buttontext", SqlDbType.NVarChar).Value = b.ButtonDisplayText
-        PlayoutCommand.Parameters.Add("@isanotherpage", SqlDbType.Int).Value = If(b.ButtonIsAnotherPage, 1, 0)
-        PlayoutCommand.Parameters.Add("@backcolour", SqlDbType.NVarChar).Value = b.ButtonBackColour.ToArgb.ToString
-        PlayoutCommand.Parameters.Add("@forecolour", SqlDbType.NVarChar).Value = b.ButtonForeColour.ToArgb.ToString
-        If PlayoutCommand.ExecuteNonQuery() = 0 Then
-            PlayoutCommand.CommandText = "INSERT INTO ButtonBoxDetails (MemberOfPage, PositionOnPage, AudioID, ButtonText, IsAnotherPage, BackColour, ForeColour) VALUES (@memberofpage, @positiononpage, @audioid, @buttontext, @isanotherpage, @backcolour, @forecolour)"
-            PlayoutCommand.ExecuteNonQuery()
-        End If
-        PlayoutConn.Close()
+        Try
+            PlayoutConn.Open()
+            Dim PlayoutCommand As New SqlCommand("UPDATE ButtonBoxDetails SET ButtonText = @buttontext, AudioID = @audioid, IsAnotherPage = @isanotherpage, BackColour = @backcolour, ForeColour = @forecolour Where MemberOfPage = @memberofpage and PositionOnPage = @positiononpage", PlayoutConn)
+            PlayoutCommand.Parameters.Add("@memberofpage", SqlDbType.Int).Value = currentpageid
+            PlayoutCommand.Parameters.Add("@positiononpage", SqlDbType.Int).Value = ButtonPosition
+            PlayoutCommand.Parameters.Add("@audioid", SqlDbType.Int).Value = b.ButtonFilePath
+            PlayoutCommand.Parameters.Add("@buttontext", SqlDbType.NVarChar).Value = b.ButtonDisplayText
+            PlayoutCommand.Parameters.Add("@isanotherpage", SqlDbType.Int).Value = If(b.ButtonIsAnotherPage, 1, 0)
+            PlayoutCommand.Parameters.Add("@backcolour", SqlDbType.NVarChar).Value = b.ButtonBackColour.ToArgb.ToString
+            PlayoutCommand.Parameters.Add("@forecolour", SqlDbType.NVarChar).Value = b.ButtonForeColour.ToArgb.ToString
+            If PlayoutCommand.ExecuteNonQuery() = 0 Then
+                PlayoutCommand.CommandText = "INSERT INTO ButtonBoxDetails (MemberOfPage, PositionOnPage, AudioID, ButtonText, IsAnotherPage, BackColour, ForeColour) VALUES (@memberofpage, @positiononpage, @audioid, @buttontext, @isanotherpage, @backcolour, @forecolour)"
+                PlayoutCommand.ExecuteNonQuery()
+            End If
+        Finally
+            PlayoutConn.Close()
+        End Try
     End Sub
 
     Private Sub CButton1_ClickButtonArea(ByVal Sender As Object, ByVal e As System.EventArgs) Handles CButton1.ClickButtonArea
