@@ -320,24 +320,4 @@ Public Class EditWindow
         End If
 
     End Sub
-    Function GetExtension(ByVal Full As String) As String
-        Dim Pos As Integer
-        ' IndexOf from each start index going backwards, so the first hit is the last dot. A path
-        ' with no dot in its file name, or an empty one, gives "".
-        For i As Integer = Full.Length - 1 To 0 Step -1
-            If Full.Substring(i, 1) = "\" OrElse Full.Substring(i, 1) = "/" Then Return ""
-            Pos = Full.IndexOf(".", i)
-            If Pos > -1 Then
-                Return Full.Substring(Pos)
-            End If
-        Next
-        Return ""
-    End Function
-    Function RemoveExtension(ByVal Full As String) As String
-        Dim between As Integer
-        between = Full.Length - GetExtension(Full).Length
-
-        Return Full.Substring(0, between)
-
-    End Function
 End Class
