@@ -130,9 +130,6 @@ Partial Public Class Form1
         End If
 
 
-        GreyLook = My.Settings.EnableGreyLook
-
-
         ' Widescreen applies only when HD is off.
         If My.Settings.widescreen = True And HD = False Then
             'widescreen 1280x800 for 16x9 screen
