@@ -217,6 +217,15 @@ Public Class AutomationTests
 
     Private Shared ReadOnly TestHour As New Date(2032, 5, 6, 14, 0, 0)
 
+    ' The current hour, for a test that enters automation on it: the program refuses automation, with
+    ' a message box, once that hour is no longer the clock's. Near its end the test waits for the next.
+    Private Shared Function CurrentHour() As Date
+        Dim clock As Date = Now
+        Dim nextHour As Date = clock.Date.AddHours(clock.Hour + 1)
+        If nextHour - clock < TimeSpan.FromSeconds(90) Then Threading.Thread.Sleep(nextHour - clock + TimeSpan.FromSeconds(1))
+        Return Now.Date.AddHours(Now.Hour)
+    End Function
+
     <Fact>
     Public Sub SequencingPlaysThePlaylistInTurnAndLogsEachItem()
         Dim token As String = Guid.NewGuid().ToString("N")
@@ -397,7 +406,7 @@ Public Class AutomationTests
         Dim token As String = Guid.NewGuid().ToString("N")
         Dim waves As String() = {SilentWave(20), SilentWave(20), SilentWave()}
         Dim ids As Integer() = {AddAudio(waves(0), "Auto A " & token, "Music", 20), AddAudio(waves(1), "Auto B " & token, "Music", 20), AddAudio(waves(2), "Advert " & token, "Adverts")}
-        Dim hour As Date = Now.Date.AddHours(Now.Hour)
+        Dim hour As Date = CurrentHour()
         Dim rows As Integer() = {AddPlaylistRow(hour, 1, ids(0), waves(0), "Auto A " & token), AddPlaylistRow(hour.AddSeconds(20), 2, ids(1), waves(1), "Auto B " & token)}
         Dim cluster As Integer = 0
         Try
@@ -508,7 +517,7 @@ Public Class AutomationTests
         Dim token As String = Guid.NewGuid().ToString("N")
         Dim waves As String() = {SilentWave(30), SilentWave(30), SilentWave(20)}
         Dim ids As Integer() = {AddAudio(waves(0), "BT A " & token, "Music", 30), AddAudio(waves(1), "BT X " & token, "Music", 30), AddAudio(waves(2), "BT B " & token, "Music", 20)}
-        Dim hour As Date = Now.Date.AddHours(Now.Hour)
+        Dim hour As Date = CurrentHour()
         Dim exact As Date = Now.AddSeconds(35)
         Dim rows As Integer() = {AddPlaylistRow(hour, 1, ids(0), waves(0), "BT A " & token, "Audio", 30), AddPlaylistRow(hour, 2, ids(1), waves(1), "BT X " & token, "Audio", 30),
             AddPlaylistRow(hour, 3, 0, "BACKTIME MARKER", "Backtime " & token, "Event", 0), AddPlaylistRow(hour, 4, ids(2), waves(2), "BT B " & token, "Audio", 20),
@@ -544,7 +553,7 @@ Public Class AutomationTests
         Dim token As String = Guid.NewGuid().ToString("N")
         Dim wave As String = SilentWave(20)
         Dim id As Integer = AddAudio(wave, "Keep " & token, "Music", 20)
-        Dim hour As Date = Now.Date.AddHours(Now.Hour)
+        Dim hour As Date = CurrentHour()
         Dim rows As Integer() = {AddPlaylistRow(hour, 1, id, wave, "Keep " & token, "Audio", 20), AddPlaylistRow(hour, 2, id, wave, "Keep " & token, "Audio", 20),
             AddPlaylistRow(hour, 3, 0, "BACKTIME MARKER", "Backtime " & token, "Event", 0), AddPlaylistRow(hour, 4, id, wave, "Keep " & token, "Audio", 20),
             AddPlaylistRow(hour, 5, 0, "EXACT TIME 00:00:00", "Exact " & token, "Event", 0)}
