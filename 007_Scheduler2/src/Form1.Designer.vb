@@ -448,7 +448,7 @@ Partial Class Form1
         Me.Combo_Loginuser.Name = "Combo_Loginuser"
         Me.Combo_Loginuser.Size = New System.Drawing.Size(208, 21)
         Me.Combo_Loginuser.TabIndex = 2
-        Me.Combo_Loginuser.ValueMember = "Password"
+        Me.Combo_Loginuser.ValueMember = "ID"
         'UsersBindingSource
         Me.UsersBindingSource.DataMember = "Users"
         Me.UsersBindingSource.DataSource = Me.PlayoutDataSet

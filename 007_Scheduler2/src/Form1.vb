@@ -240,7 +240,18 @@ Partial Public Class Form1
 
     Private Sub But_Login_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles But_Login.Click
         Dim user As DataRowView = Combo_Loginuser.SelectedItem
-        If user IsNot Nothing AndAlso TxtPassword.Text = Combo_Loginuser.SelectedValue.ToString Then
+        ' The user list holds no passwords: the chosen user's is read at login and compared here,
+        ' where case counts (the server's default collation ignores it).
+        Dim stored As Object = Nothing
+        If user IsNot Nothing Then
+            Using conn As New SqlConnection(My.Settings.playoutConnectionString)
+                Dim cmd As New SqlCommand("SELECT Password FROM Users WHERE ID = @id", conn)
+                cmd.Parameters.AddWithValue("@id", Combo_Loginuser.SelectedValue)
+                conn.Open()
+                stored = cmd.ExecuteScalar
+            End Using
+        End If
+        If stored IsNot Nothing AndAlso TxtPassword.Text = stored.ToString Then
             CurrentSecurityLevel = Val(user("SecurityLevel").ToString)
         Else
             CurrentSecurityLevel = 0

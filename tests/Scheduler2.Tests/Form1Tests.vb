@@ -78,6 +78,7 @@ Public Class Form1Tests
             Dim settings = Find(Of TabPage)(f, "Tab_Settings")
             Assert.False(settings.Enabled)
             Dim users = Find(Of ComboBox)(f, "Combo_Loginuser")
+            Assert.All(users.Items.Cast(Of DataRowView)(), Sub(r) Assert.True(IsDBNull(r("Password"))))
             users.SelectedIndex = users.Items.Cast(Of DataRowView)().ToList().FindIndex(Function(r) r("Username").ToString = "admin")
             Find(Of TextBox)(f, "TxtPassword").Text = "nimda"
             Assert.True(Answering(Sub(d) d.Close(), Sub() Find(Of Button)(f, "But_Login").PerformClick()))

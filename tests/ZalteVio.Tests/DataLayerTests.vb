@@ -97,4 +97,12 @@ Public Class DataLayerTests
         Assert.Null(ds.BigButtonBoxNames.FindByButtonBoxPageNumber(CInt(page)))
     End Sub
 
+    <Fact>
+    Public Sub TheUsersListLoadsNoPasswords()
+        ' As Form1's start and the login dialog fill it.
+        Dim ds As New PlayoutDataSet()
+        Assert.True(New UsersTableAdapter().Fill(ds.Users) > 0)
+        Assert.All(ds.Users, Sub(r) Assert.True(r.IsNull("Password")))
+    End Sub
+
 End Class

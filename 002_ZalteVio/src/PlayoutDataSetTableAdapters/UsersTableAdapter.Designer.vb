@@ -112,7 +112,7 @@ Namespace PlayoutDataSetTableAdapters
             Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT ID, Username, Password, SecurityLevel FROM Users"
+            Me._commandCollection(0).CommandText = "SELECT ID, Username, SecurityLevel FROM Users"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
         

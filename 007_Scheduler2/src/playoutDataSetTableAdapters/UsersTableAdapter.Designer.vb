@@ -143,7 +143,7 @@ Namespace playoutDataSetTableAdapters
             Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT [ID], [Username], [Password], [SecurityLevel] FROM dbo.Users"
+            Me._commandCollection(0).CommandText = "SELECT [ID], [Username], [SecurityLevel] FROM dbo.Users"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
         
