@@ -17,8 +17,12 @@ Namespace My
             ' Declared As Object, so Name is resolved late-bound at run time, and only the simple
             ' name is compared, ignoring version, culture and public key.
             Dim AssemblyName As Object = New System.Reflection.AssemblyName(e.Name)
+            ' A library loaded from its resource bytes before (no dynamic assembly, no file) is
+            ' handed back, so that each loads once and its types stay the same types.
+            For Each loaded As System.Reflection.Assembly In AppDomain.CurrentDomain.GetAssemblies()
+                If Not loaded.IsDynamic AndAlso loaded.Location = "" AndAlso loaded.GetName().Name = AssemblyName.Name Then Return loaded
+            Next
             If AssemblyName.Name = "AudioPlayer2010" Then
-                ' Each call loads a fresh copy from the resource bytes; nothing is cached here.
                 Return System.Reflection.Assembly.Load(My.Resources.AudioPlayer2010)
             ElseIf AssemblyName.Name = "CButtonLib" Then
                 Return System.Reflection.Assembly.Load(My.Resources.CButtonLib)
